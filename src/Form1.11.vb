@@ -547,7 +547,7 @@ zz:             Next
 
         For lact As Integer = 0 To 13
             LactFit.X(lact) = CType(GridLact.Item(0, lact).Value, Double)
-            For c = 1 To 3
+            For c As Integer = 1 To 3
                 sngParArr(lact, c) = CType(GridLact.Item(c, lact).Value, Double)
             Next
         Next

@@ -391,6 +391,13 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Function Markov_par_1() As Array
+        Return Nothing
+    End Function
+    Private Function Markov_par_2() As Array
+        Return Nothing
+    End Function
+
     Private Sub OnTimedEvent(ByVal source As Object, ByVal e As ElapsedEventArgs)
         report()
     End Sub

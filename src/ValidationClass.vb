@@ -1,0 +1,5 @@
+Public Class ValidationClass
+    Public Function lactValidate() As Boolean
+        Return True
+    End Function
+End Class
