@@ -305,19 +305,12 @@ Partial Public Class Form1
         CmdNextRep.Enabled = False
     End Sub
     Private Sub CaptureScreen()
-        ' Copies the client area of GroupBox14 into memoryImage before printing. Both device
-        ' contexts are released at the end because the Graphics objects cannot be used while an
-        ' HDC is held.
+        ' Copies the client area of GroupBox14, as shown on screen, into memoryImage before printing.
         Dim myGraphics As System.Drawing.Graphics = Me.GroupBox14.CreateGraphics()
         Dim s As System.Drawing.Size = Me.GroupBox14.Size
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(memoryImage)
-        Dim dc1 As IntPtr = myGraphics.GetHdc
-        Dim dc2 As IntPtr = memoryGraphics.GetHdc
-
-        BitBlt(dc2, 0, 0, Me.GroupBox14.ClientRectangle.Width, Me.GroupBox14.ClientRectangle.Height, dc1, 0, 0, 13369376)
-        myGraphics.ReleaseHdc(dc1)
-        memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.CopyFromScreen(Me.GroupBox14.PointToScreen(Point.Empty), Point.Empty, Me.GroupBox14.ClientRectangle.Size)
     End Sub
     Private Sub CmdPrintPar_Click(sender As System.Object, e As System.EventArgs) Handles CmdPrintPar.Click
         CaptureScreen()
