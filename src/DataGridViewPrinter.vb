@@ -15,7 +15,6 @@ Public Class DataGridViewPrinter
         DataGridViewPrinter.title = title
         DataGridViewPrinter.comment = comment
         Using doc As New Printing.PrintDocument
-            doc.DocumentName = title
             AddHandler doc.BeginPrint, Sub() nextRow = 0
             AddHandler doc.PrintPage, AddressOf PrintPage
             If showDialog Then
