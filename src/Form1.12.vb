@@ -305,12 +305,8 @@ Partial Public Class Form1
         CmdNextRep.Enabled = False
     End Sub
     Private Sub CaptureScreen()
-        ' Copies the client area of GroupBox14, as shown on screen, into memoryImage before printing.
-        Dim myGraphics As System.Drawing.Graphics = Me.GroupBox14.CreateGraphics()
-        Dim s As System.Drawing.Size = Me.GroupBox14.Size
-        memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
-        Dim memoryGraphics As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(memoryImage)
-        memoryGraphics.CopyFromScreen(Me.GroupBox14.PointToScreen(Point.Empty), Point.Empty, Me.GroupBox14.ClientRectangle.Size)
+        ' Copies the client area of GroupBox14 into memoryImage before printing.
+        memoryImage = New ScreenShot.ScreenCapture().CaptureWindow(Me.GroupBox14.Handle)
     End Sub
     Private Sub CmdPrintPar_Click(sender As System.Object, e As System.EventArgs) Handles CmdPrintPar.Click
         CaptureScreen()

@@ -16,21 +16,42 @@ Namespace ScreenShot
         End Function
 
         ''' <summary>
-        ''' Saves the window (control) of the given handle, as it is shown on the screen, to fileName
-        ''' in the given format. The file is written through a stream so that the path goes through
-        ''' the runtime's own file calls.
+        ''' Returns a picture of the window (control) of the given handle with all it holds, each
+        ''' control drawn by itself, so parts scrolled or moved off the screen come out too.
+        ''' </summary>
+        Public Function CaptureWindow(ByVal handle As IntPtr) As Image
+            Dim ctl As Control = Control.FromHandle(handle)
+            Dim img As New Bitmap(ctl.ClientSize.Width, ctl.ClientSize.Height)
+            Using g As Graphics = Graphics.FromImage(img)
+                DrawControl(ctl, g, ctl.PointToScreen(Point.Empty))
+            End Using
+            Return img
+        End Function
+
+        ''' <summary>
+        ''' Saves the window (control) of the given handle as CaptureWindow pictures it to fileName in
+        ''' the given format, through a stream so that the path goes through the runtime's file calls.
         ''' </summary>
         Public Sub CaptureWindowToFile(ByVal handle As IntPtr, ByVal filename As String, ByVal format As Imaging.ImageFormat)
-            Dim ctl As Control = Control.FromHandle(handle)
-            Dim area As Rectangle = ctl.RectangleToScreen(ctl.ClientRectangle)
-            Using img As New Bitmap(area.Width, area.Height)
-                Using g As Graphics = Graphics.FromImage(img)
-                    g.CopyFromScreen(area.Location, Point.Empty, area.Size)
-                End Using
-                Using fs As New IO.FileStream(filename, IO.FileMode.Create)
-                    img.Save(fs, format)
-                End Using
+            Using img As Image = CaptureWindow(handle), fs As New IO.FileStream(filename, IO.FileMode.Create)
+                img.Save(fs, format)
             End Using
+        End Sub
+
+        ''' <summary>
+        ''' Draws ctl and then its visible children over it; origin is the screen point of the
+        ''' picture's top left corner. Mono's DrawToBitmap draws a control without its children.
+        ''' </summary>
+        Private Sub DrawControl(ByVal ctl As Control, ByVal g As Graphics, ByVal origin As Point)
+            Using part As New Bitmap(ctl.Width, ctl.Height)
+                ctl.DrawToBitmap(part, New Rectangle(Point.Empty, ctl.Size))
+                Dim at As Point = ctl.PointToScreen(Point.Empty)
+                g.DrawImage(part, at.X - origin.X, at.Y - origin.Y)
+            End Using
+            For i As Integer = ctl.Controls.Count - 1 To 0 Step -1
+                Dim child As Control = ctl.Controls(i)
+                If child.Visible AndAlso child.Width > 0 AndAlso child.Height > 0 Then DrawControl(child, g, origin)
+            Next
         End Sub
     End Class
 End Namespace
