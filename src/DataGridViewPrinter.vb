@@ -36,8 +36,8 @@ Public Class DataGridViewPrinter
 
     ''' <summary>
     ''' Draws the title and comment, then the column headers and as many rows as fit on the page,
-    ''' each column as wide as in the grid; the rows left over go on the next page. All is drawn in
-    ''' points: Mono's printing places text in points whatever the page unit.
+    ''' each column as many points wide as the grid's is pixels; the rows left over go on the next
+    ''' page. All is drawn in points: Mono's printing places text in points whatever the page unit.
     ''' </summary>
     Private Shared Sub PrintPage(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs)
         Dim g As Graphics = e.Graphics
@@ -55,7 +55,7 @@ Public Class DataGridViewPrinter
                 x = left
                 For Each col As DataGridViewColumn In grid.Columns
                     If col.Visible Then
-                        Dim cell As New RectangleF(x, y, col.Width * 0.75F, rowHeight)
+                        Dim cell As New RectangleF(x, y, col.Width, rowHeight)
                         If row < 0 Then
                             g.FillRectangle(Brushes.LightGray, cell)
                             g.DrawString(col.HeaderText, headFont, Brushes.Black, cell)
