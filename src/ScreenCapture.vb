@@ -43,11 +43,15 @@ Namespace ScreenShot
         ''' picture's top left corner. Mono's DrawToBitmap draws a control without its children.
         ''' </summary>
         Private Sub DrawControl(ByVal ctl As Control, ByVal g As Graphics, ByVal origin As Point)
+            Dim at As Point = ctl.PointToScreen(Point.Empty) - New Size(origin)
             Using part As New Bitmap(ctl.Width, ctl.Height)
                 ctl.DrawToBitmap(part, New Rectangle(Point.Empty, ctl.Size))
-                Dim at As Point = ctl.PointToScreen(Point.Empty)
-                g.DrawImage(part, at.X - origin.X, at.Y - origin.Y)
+                g.DrawImage(part, at)
             End Using
+            ' Mono keeps the text of an editable combo box in an inner box that is not among its Controls.
+            If TypeOf ctl Is ComboBox AndAlso CType(ctl, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then
+                TextRenderer.DrawText(g, ctl.Text, ctl.Font, at + New Size(3, 3), ctl.ForeColor)
+            End If
             For i As Integer = ctl.Controls.Count - 1 To 0 Step -1
                 Dim child As Control = ctl.Controls(i)
                 If child.Visible AndAlso child.Width > 0 AndAlso child.Height > 0 Then DrawControl(child, g, origin)
