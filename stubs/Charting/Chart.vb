@@ -42,7 +42,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             If Not BorderlineColor.IsEmpty Then g.DrawRectangle(New Pen(BorderlineColor), 0, 0, Width - 1, Height - 1)
             Dim r As RectangleF = New RectangleF(6, 4, Width - 12, Height - 10)
             Dim center As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
-            For Each t In Titles
+            For Each t As Title In Titles
                 Dim f As Font = If(t.Font, Font)
                 Dim h As Single = g.MeasureString(t.Text, f, CInt(r.Width)).Height
                 g.DrawString(t.Text, f, Brushes.Black, New RectangleF(r.X, r.Y, r.Width, h), center)
@@ -60,8 +60,12 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Dim other As New DataPoint With {.LegendText = pie("CollectedLegendText")}
                 For i = 0 To pie.Points.Count - 1
                     Dim p = pie.Points(i)
-                    If p.Color.IsEmpty Then p.Color = Palette(i Mod Palette.Length)
-                    If p.YValue * 100 / total < limit Then other.YValue += p.YValue Else slices.Add(p)
+                    If p.YValue * 100 / total < limit Then
+                        other.YValue += p.YValue
+                    Else
+                        slices.Add(New DataPoint With {.YValue = p.YValue, .LegendText = If(p.LegendText <> "", p.LegendText, p.AxisLabel),
+                                   .Color = If(p.Color.IsEmpty, Palette(i Mod Palette.Length), p.Color)})
+                    End If
                 Next
                 If other.YValue > 0 Then other.Color = Palette(slices.Count Mod Palette.Length) : slices.Add(other)
             End If
@@ -69,8 +73,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             ' Legend: one row of texts at the top, for the pie's slices or for the series.
             If Legends.Count > 0 AndAlso Legends(0).Enabled Then
                 Dim items As New List(Of KeyValuePair(Of String, Color))
-                For Each p In slices
-                    items.Add(New KeyValuePair(Of String, Color)(If(p.LegendText <> "", p.LegendText, p.AxisLabel), p.Color))
+                For Each p As DataPoint In slices
+                    items.Add(New KeyValuePair(Of String, Color)(p.LegendText, p.Color))
                 Next
                 For i = 0 To drawn.Count - 1
                     If drawn(i).ChartType <> SeriesChartType.Pie Then items.Add(New KeyValuePair(Of String, Color)(If(drawn(i).LegendText <> "", drawn(i).LegendText, drawn(i).Name), SeriesColor(drawn(i), i)))
@@ -93,7 +97,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Dim sum As Double = slices.Sum(Function(p) p.YValue)
                 Dim angle As Single = -90
                 Dim lf As Font = If(pie.Font, Font)
-                For Each p In slices
+                For Each p As DataPoint In slices
                     Dim sweep As Single = CSng(p.YValue / sum * 360)
                     g.FillPie(New SolidBrush(p.Color), box.X, box.Y, box.Width, box.Height, angle, sweep)
                     g.DrawPie(Pens.White, box.X, box.Y, box.Width, box.Height, angle, sweep)
@@ -148,8 +152,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Dim near As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center}
             Dim baseV As Double = Math.Min(Math.Max(If(Double.IsNaN(area.AxisX.Crossing), y0, area.AxisX.Crossing), y0), y1)
             g.DrawLine(Pens.Black, map(x0, If(isCat, baseV, y0)), map(x1, If(isCat, baseV, y0)))
-            g.DrawLine(Pens.Black, map(x0, y0), map(x0, y1))
-            If upright Then g.DrawLine(Pens.Black, plot.X, plot.Bottom, plot.Right, plot.Bottom)
+            If upright Then g.DrawLine(Pens.Black, plot.X, plot.Bottom, plot.Right, plot.Bottom) Else g.DrawLine(Pens.Black, map(x0, y0), map(x0, y1))
             For i = 0 To yTicks.Count - 1
                 Dim p = map(If(area.AxisX.IsReversed, x1, x0), yTicks(i))
                 If upright Then
@@ -230,17 +233,17 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Return value.ToString(s.LabelFormat)
         End Function
 
-        ''' <summary>An axis range and step of 1, 2 or 5 times a power of ten giving about five steps; a set Minimum
-        ''' or Maximum is kept.</summary>
+        ''' <summary>An axis range and step of 1, 2 or 5 times a power of ten giving three to seven steps; a set Minimum
+        ''' or Maximum is kept, and an automatic maximum leaves a step above the highest value for its label.</summary>
         Private Shared Sub AxisRange(ByVal ax As Axis, ByVal lo As Double, ByVal hi As Double, ByRef a0 As Double, ByRef a1 As Double, ByRef stp As Double)
             If Not Double.IsNaN(ax.Minimum) Then lo = ax.Minimum
             If Not Double.IsNaN(ax.Maximum) Then hi = ax.Maximum
             If hi <= lo Then hi = lo + 1
-            Dim raw As Double = (hi - lo) / 5
+            Dim raw As Double = (hi - lo) / 7
             Dim mag As Double = Math.Pow(10, Math.Floor(Math.Log10(raw)))
             stp = If(raw <= mag, mag, If(raw <= 2 * mag, 2 * mag, If(raw <= 5 * mag, 5 * mag, 10 * mag)))
             a0 = If(Double.IsNaN(ax.Minimum), Math.Floor(lo / stp) * stp, lo)
-            a1 = If(Double.IsNaN(ax.Maximum), Math.Ceiling(hi / stp) * stp, hi)
+            a1 = If(Double.IsNaN(ax.Maximum), (Math.Floor(hi / stp) + 1) * stp, hi)
         End Sub
     End Class
 End Namespace

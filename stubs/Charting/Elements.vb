@@ -156,10 +156,13 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Public Sub DataBindXY(ByVal xs As IEnumerable, ByVal ys As IEnumerable)
             Clear()
-            Dim yv = ys.Cast(Of Object)().ToList()
+            Dim yv As New List(Of Object)
+            For Each yi As Object In ys
+                yv.Add(yi)
+            Next
             Dim i As Integer = 0
-            For Each x In xs
-                AddXY(x, yv(i))
+            For Each xi As Object In xs
+                AddXY(xi, yv(i))
                 i += 1
             Next
         End Sub
