@@ -47,7 +47,7 @@ Partial Public Class Form1
         ReDim titleFi(numOfRowFi)
         ReDim titleFi2(numOfRowFi)
         ReDim titleSec(numOfRowSec)
-        ReDim titleSec2(numOfRowFi)
+        ReDim titleSec2(numOfRowSec)
 
         'First Repro and insert them on COmboboxes
         For i As Integer = 0 To numOfRowFi - 1 - cherryPick
