@@ -12,7 +12,7 @@ DOUBLE = [("G", 0), ("P", 7), ("G", 3), ("G", 7)] + OV[1:]
 PRE = lambda i, h="G": [("P", 0), ("P", 14), (h, i)] + OV[1:]
 TIMED = [("Ovsynch-56", OV), ("Ovsynch-48", OV), ("Ovsynch+CIDR", OVC), ("Ovsynch-hCG", OVH),
          ("Cosynch-72", CO("G", 3)), ("Cosynch-48", CO("G", 2)), ("Cosynch-72+CIDR", CO("G+CIDR", 3)),
-         ("Cosynch-48+CIDR", CO("G+CIDR", 2)), ("5-d Cosynch+CIDR", FIVE), ("G-6-G", G6G)]
+         ("Cosynch-48+CIDR", CO("G+CIDR", 2)), ("Cosynch-5d+CIDR", FIVE), ("G-6-G", G6G)]
 SELECT = [("Select Synch & TAI", CO("G", 3)), ("Select Synch+CIDR & TAI", CO("G+CIDR", 3))]
 HEAT = ("Heat detection", [])
 # Entries 0-3 get the "+CherryPick" copies (first count 20); entry 14 of both lists is heat detection.
