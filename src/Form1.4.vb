@@ -44,10 +44,10 @@ Partial Public Class Form1
             cherryPick = 4
             numOfRowFi = numOfRowFi + cherryPick
         End If
-        ReDim titleFi(numOfRowFi)
-        ReDim titleFi2(numOfRowFi)
-        ReDim titleSec(numOfRowSec)
-        ReDim titleSec2(numOfRowSec)
+        ReDim titleFi(numOfRowFi - 1)
+        ReDim titleFi2(numOfRowFi - 1)
+        ReDim titleSec(numOfRowSec - 1)
+        ReDim titleSec2(numOfRowSec - 1)
 
         'First Repro and insert them on COmboboxes
         For i As Integer = 0 To numOfRowFi - 1 - cherryPick

@@ -660,15 +660,15 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
         ' in columns 0 and 1.
         cntp = ds.Tables("Data").Rows(0).Item(2) 'Rows count -3 titles
         cnts = ds.Tables("Data").Rows(0).Item(3) 'Rows count -3 titles
-        ReDim pr(cntp) : ReDim S2(cnts)
+        ReDim pr(cntp - 1) : ReDim S2(cnts - 1)
         For It1 = 0 To cntp - 1
             pr(It1) = ds.Tables("Data").Rows(It1).Item(0)
         Next
         For It1 = 0 To cnts - 1
             S2(It1) = ds.Tables("Data").Rows(It1).Item(1)
         Next
-        CmbFiSer.DataSource = pr
         CmbSecSer.DataSource = S2
+        CmbFiSer.DataSource = pr
         For It1 = 0 To 6
             wd(It1) = WeekdayName(It1 + 1)
         Next
