@@ -58,7 +58,7 @@ Module MainModule
     Public Ration(11) As Double
     Public DMIEQ As String
     Public Const CullBase As Single = 0.35
-    Public linkAddress As String = "http://tools.example/repro/"
+    Public linkAddress As String = My.Settings.UpdateAddress
     Public Const abortBase As Single = 0.244
 
     Function daystoM(ByVal Days As Integer, Optional ByVal type As Boolean = False) As Integer
