@@ -134,7 +134,13 @@ Partial Public Class Form1
 
     Private Sub LnkPdf_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LnkPdf.LinkClicked
 
-        System.Diagnostics.Process.Start("GALNENIA-DairyRepro$-Instructions.pdf")
+        ' Mono does not hand a document to xdg-open itself (Process.Start fails on it), so on Linux
+        ' the file goes to xdg-open, which opens it in the system's viewer.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", "GALNENIA-DairyRepro$-Instructions.pdf")
+        Else
+            System.Diagnostics.Process.Start("GALNENIA-DairyRepro$-Instructions.pdf")
+        End If
     End Sub
 
     Private Sub DataHDays_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataHdays2.CellFormatting, DataHDays.CellFormatting
