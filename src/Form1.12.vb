@@ -391,11 +391,12 @@ Partial Public Class Form1
 
     End Sub
 
+    ' The same chains as the sequential branch of run(); the token there is never cancelled.
     Private Function Markov_par_1() As Array
-        Return Nothing
+        Return MarkovChains(PregFact1, repProb1, pregloss, LeaveA, VWP1, cutOffD1, 1, CancellationToken.None)
     End Function
     Private Function Markov_par_2() As Array
-        Return Nothing
+        Return MarkovChains(PregFact2, repProb2, pregLoss2, LeaveA2, VWP2, cutOffD2, 2, CancellationToken.None)
     End Function
 
     Private Sub OnTimedEvent(ByVal source As Object, ByVal e As ElapsedEventArgs)
