@@ -275,6 +275,8 @@ Partial Public Class Form1
         ' it. Results go into milkParr column L (1 to 3), and column 0 stays unused.
         For L = 1 To 3
             XYdirect(L)
+            ' Incomplete data (XYdirect's message): no fit
+            If Nodata Then Exit Sub
             LactFit.LMNoLinearFit(LactFit.X, LactFit.Y, c, minF, iter, maxFun)
             For k = 0 To UBound(c) ' to fill the parameters
                 milkParr(k, L) = c(k)
