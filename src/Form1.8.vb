@@ -238,7 +238,7 @@ Partial Public Class Form1
             Next
 
             'Statement to enforce steadiness
-            If j > 30 AndAlso j >= sdsds * (LastLact + 1) And NewTot = 0 And StateProb(1, 1, 0) - tmp5(j - 30) <= 0.0000000001 Then
+            If j > 30 AndAlso j >= sdsds * (LastLact + 1) And NewTot = 0 AndAlso StateProb(1, 1, 0) - tmp5(j - 30) <= 0.0000000001 Then
                 ' bptime is never reset, so steadiness is declared after RunAfter qualifying days
                 ' in total, not necessarily consecutive. A day qualifies when all lactations have
                 ' had time to fill, no row exceeds the entry state, and the entry state has not
