@@ -275,6 +275,8 @@ Partial Public Class Form1
         ' it. Results go into milkParr column L (1 to 3), and column 0 stays unused.
         For L = 1 To 3
             XYdirect(L)
+            ' Incomplete data (XYdirect's message): no fit
+            If Nodata Then Exit Sub
             LactFit.LMNoLinearFit(LactFit.X, LactFit.Y, c, minF, iter, maxFun)
             For k = 0 To UBound(c) ' to fill the parameters
                 milkParr(k, L) = c(k)
@@ -380,11 +382,12 @@ Partial Public Class Form1
 
     End Sub
 
+    ' The same chains as the sequential branch of run(); the token there is never cancelled.
     Private Function Markov_par_1() As Array
-        Return Nothing
+        Return MarkovChains(PregFact1, repProb1, pregloss, LeaveA, VWP1, cutOffD1, 1, CancellationToken.None)
     End Function
     Private Function Markov_par_2() As Array
-        Return Nothing
+        Return MarkovChains(PregFact2, repProb2, pregLoss2, LeaveA2, VWP2, cutOffD2, 2, CancellationToken.None)
     End Function
 
     Private Sub OnTimedEvent(ByVal source As Object, ByVal e As ElapsedEventArgs)
