@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ' Makes Form1 as the program does (its default instance) and answers its message boxes.
 Module FormHost
     Public Messages As New List(Of String)
@@ -15,14 +17,16 @@ Module FormHost
         Return f
     End Function
 
-    ' Runs an action while a timer closes each message box that it opens, keeping their texts.
+    ' Runs an action while a timer answers each message box it opens with its first button
+    ' (OK, Yes), keeping the texts in Messages.
     Public Sub AnswerMessages(action As Action)
-        Dim t As New Timer With {.Interval = 200}
+        Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If frm.GetType().Name.Contains("MessageBox") Then
-                                       Messages.Add(String.Join(" ", frm.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & frm.Text)
-                                       frm.Close()
+                                   Dim text = frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                   If text IsNot Nothing Then
+                                       Messages.Add(CStr(text.GetValue(frm)))
+                                       CType(frm.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), Button())(0).PerformClick()
                                    End If
                                Next
                            End Sub
@@ -32,5 +36,15 @@ Module FormHost
         Finally
             t.Stop()
         End Try
+    End Sub
+
+    ' Lets the form work until done() holds, at most the given minutes.
+    Public Sub WaitFor(done As Func(Of Boolean), Optional minutes As Double = 1)
+        Dim until = Now.AddMinutes(minutes)
+        While Not done() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(1)
+        End While
+        Assert.True(done(), "timed out")
     End Sub
 End Module
