@@ -1,15 +1,76 @@
 Public Class RunTests
-    <Fact>
-    Public Sub Run_and_results_for_both_programs()
-        Dim f = StartForm1()
-        f.CmdNextRep.PerformClick()
-        Dim t0 = Now
+    Private Sub Run(f As markov.Form1)
         AnswerMessages(Sub()
                            f.CmdRun2.PerformClick()
                            WaitFor(Function() f.LblStat.Text = "Results are ready", 30)
                        End Sub)
-        Console.WriteLine("run took " & (Now - t0).ToString())
         f.CmdRes.PerformClick()
-        Console.WriteLine(f.LblProfitCow.Text)
+        Assert.Same(f.TabResult, f.TabPar.SelectedTab)
+    End Sub
+
+    Private Function NetValue(f As markov.Form1, program As Integer) As Double
+        Return CDbl(f.DataEconomic(program, 0).Value)
+    End Function
+
+    <Fact>
+    Public Sub Run_compares_the_current_program_with_another_alternative()
+        Dim f = StartForm1()
+        f.CmdNextRep.PerformClick()
+        f.CmbFiSer2.SelectedIndex = 14    ' heat detection only
+        Run(f)
+        Assert.InRange(NetValue(f, 1), 500, 5000)
+        Assert.InRange(NetValue(f, 2), 500, 5000)
+        Assert.NotEqual(NetValue(f, 1), NetValue(f, 2))
+        Assert.Equal(Math.Round(NetValue(f, 2) - NetValue(f, 1), 1), CDbl(f.DataEconomic(3, 0).Value), 1)
+        Assert.NotEqual("", f.LblProfit.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Sequential_run_of_the_same_programs_gives_the_same_figures()
+        Dim f = StartForm1()
+        f.CmdNextRep.PerformClick()
+        f.OptSeq.Checked = True
+        Run(f)
+        Assert.InRange(NetValue(f, 1), 500, 5000)
+        Assert.Equal(NetValue(f, 1), NetValue(f, 2))
+    End Sub
+
+    <Fact>
+    Public Sub Cancel_stops_a_running_simulation()
+        Dim f = StartForm1()
+        f.CmdNextRep.PerformClick()
+        AnswerMessages(Sub()
+                           f.CmdRun2.PerformClick()
+                           WaitFor(Function() Val(f.SlblP1.Text) > 5)
+                       End Sub)
+        f.CmdCancel.PerformClick()
+        Assert.Equal(" The program has been canceled", f.LblStat.Text)
+        Assert.True(f.CmdRun2.Enabled)
+        ' A day under way ends, then the day count stands still.
+        Dim day = ""
+        For i = 1 To 2
+            day = f.SlblP1.Text
+            Dim until = Now.AddSeconds(3)
+            While Now < until
+                Application.DoEvents()
+            End While
+        Next
+        Assert.Equal(day, f.SlblP1.Text)
+        Assert.False(f.CmdRes.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Run_refuses_two_pregnancy_checks_and_an_incomplete_lactation_grid()
+        Dim f = StartForm1()
+        f.CmdNextRep.PerformClick()
+        f.UltraCst.Value = 50
+        AnswerMessages(Sub() f.CmdRun2.PerformClick())
+        Assert.Contains("Please use just one type of pregnancy check by providing the appropriate cost!", Messages)
+        f.UltraCst.Value = 0
+        f.GridLact.Item(3, 2).Value = 0
+        AnswerMessages(Sub() f.CmdRun2.PerformClick())
+        Assert.Contains("There are something wrong in inputting the lactation curve in tabPar2", Messages)
+        Assert.True(f.CmdRun2.Enabled)
+        Assert.False(f.CmdCancel.Enabled)
     End Sub
 End Class

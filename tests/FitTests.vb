@@ -1,0 +1,27 @@
+Public Class FitTests
+    <Fact>
+    Public Sub Next_fits_the_milk_curves_to_the_grid_and_opens_the_reproduction_tab()
+        Dim f = StartForm1("MainAdminLogon")
+        f.CmdNextRep.PerformClick()
+        Assert.True(f.TabPar.TabPages.Contains(f.TabRepro))
+        Assert.Equal(24, f.CmbFiSer.Items.Count)
+        Assert.Equal(15, f.CmbSecSer2.Items.Count)
+        ' Initialization hands the fitted parameters to MilkBot.
+        f.CmdInit.PerformClick()
+        For p As Byte = 1 To 3
+            For r = 0 To 13
+                Dim dim_ = CInt(f.GridLact.Item(0, r).Value)
+                Assert.InRange(markov.MainModule.MilkBot(p, dim_) - CDbl(f.GridLact.Item(p, r).Value), -4, 4)
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Next_with_an_incomplete_grid_says_so_and_does_not_fit()
+        Dim f = StartForm1()
+        f.GridLact.Item(2, 5).Value = 0
+        AnswerMessages(Sub() f.CmdNextRep.PerformClick())
+        Assert.Contains("The data should be complete", Messages)
+        Assert.False(f.TabPar.TabPages.Contains(f.TabRepro))
+    End Sub
+End Class
