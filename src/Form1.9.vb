@@ -92,7 +92,7 @@ Partial Public Class Form1
             DataRepSummary.Item(2, 7).ToolTipText = "Comma seperated heat breds for" & vbCrLf & "Presynch-Ovsynch+cherryPick"
             DataRepSummary.Item(2, 8).ToolTipText = "Comma seperated conception rates for" & vbCrLf & "Presynch-Ovsynch+cherryPick"
         Else
-            If Me.HBBFTAI.Enabled Then
+            If Me.HBBFTAI2.Enabled Then
                 Me.DataRepSummary.Item(2, 7).Value = Me.HBBFTAI2.Value
                 Me.DataRepSummary.Item(2, 8).Value = Me.CRHBBFTAI2.Value
             Else
