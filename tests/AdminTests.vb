@@ -1,7 +1,7 @@
 Public Class AdminTests
     <Fact>
     Public Sub ReproShow_fills_both_programs_and_Button2_shows_the_summary()
-        Dim f = StartAnew("AdminLogon")
+        Dim f = StartForm1("AdminLogon")
         f.CmdNextRep.PerformClick()
         markov.My.MyProject.Forms.ReproDynamic = Nothing
         f.CmdReproShow.PerformClick()
@@ -18,7 +18,7 @@ Public Class AdminTests
     ' Each program's heat breds before the first TAI are shown by whether its own box is in use.
     <Fact>
     Public Sub Summary_shows_each_programs_own_heat_breds()
-        Dim f = StartAnew("AdminLogon")
+        Dim f = StartForm1("AdminLogon")
         f.CmdNextRep.PerformClick()
         f.CmbFiSer.SelectedIndex = f.CmbFiSer.FindStringExact("G-6-G")
         Assert.False(f.HBBFTAI.Enabled)
@@ -30,7 +30,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub Run_tab_initializes_loads_a_saved_state_and_reads_own_data()
-        Dim f = StartAnew("MainAdminLogon")
+        Dim f = StartForm1("MainAdminLogon")
         f.CmdNextRep.PerformClick()
         f.TabPar.SelectedTab = f.TabRun
         f.CmdInit.PerformClick()
@@ -53,7 +53,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub ReproForm_shows_programs_dynamics_and_prints_the_weekday_grid()
-        Dim f = StartAnew()
+        Dim f = StartForm1()
         f.Button1.PerformClick()
         Dim r = markov.My.MyProject.Forms.ReproForm
         Assert.True(r.CmbFiSer.Items.Count > 0 AndAlso r.CmbSecSer.Items.Count > 0)

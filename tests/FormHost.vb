@@ -9,6 +9,10 @@ Module FormHost
         If role = "" Then IO.File.Delete(status) Else IO.File.WriteAllText(status, role)
         markov.MainModule.Admin = False
         markov.MainModule.MainAdmin = False
+        ' The form of the test before is closed as its user does: FormClosing stops its start-up
+        ' update check, whose Invoke on a form only disposed would throw on that thread.
+        Dim before = markov.My.MyProject.Forms.m_Form1
+        If before IsNot Nothing AndAlso Not before.IsDisposed Then before.Close()
         markov.My.MyProject.Forms.Form1 = Nothing
         Messages.Clear()
         Dim f As markov.Form1 = markov.My.MyProject.Forms.Form1

@@ -2,7 +2,7 @@ Public Class PrintTests
     ' CmdPrintPar is never shown (Visible False in the designer), so its Click is raised as the button would.
     <Fact>
     Public Sub PrintPar_prints_the_lactation_panel()
-        Dim f = StartAnew()
+        Dim f = StartForm1()
         Dim before = Pdfs()
         ClickHidden(f.CmdPrintPar)
         WaitForNewPdf(before)
@@ -10,7 +10,7 @@ Public Class PrintTests
 
     <Fact>
     Public Sub Capture_buttons_save_the_results_panels_on_the_desktop()
-        Dim f = StartAnew("AdminLogon")
+        Dim f = StartForm1("AdminLogon")
         f.CmdNextRep.PerformClick()
         ClickHidden(f.Button2)
         f.TabPar.SelectedTab = f.TabResult

@@ -41,7 +41,7 @@ Public Class UpdateTests
             markov.MainModule.linkAddress = "http://127.0.0.1:" & port & "/"
             Dim f As markov.Form1 = Nothing
             AnswerMessages(Sub()
-                               f = StartAnew()
+                               f = StartForm1()
                                WaitFor(Function() f.CmdUpdateTool.Enabled, 0.5)
                            End Sub)
             Assert.Equal("Update to 9.9.9", f.CmdUpdateTool.Text)
@@ -65,7 +65,7 @@ Public Class UpdateTests
         Dim oldLink = markov.MainModule.linkAddress
         markov.MainModule.linkAddress = "http://127.0.0.1:" & FreePort() & "/"
         Try
-            Dim f = StartAnew()
+            Dim f = StartForm1()
             ' Lets the start-up check (checkThread) end.
             Dim check = CType(GetType(markov.Form1).GetField("checkThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Threading.Thread)
             WaitFor(Function() Not check.IsAlive, 0.5)
@@ -90,7 +90,7 @@ Public Class UpdateTests
         Dim oldPath = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", bin & ":" & oldPath)
         Try
-            Dim f = StartAnew()
+            Dim f = StartForm1()
             f.TabPar.SelectedTab = f.TabAbout
             GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.LnkPdf, {New LinkLabelLinkClickedEventArgs(f.LnkPdf.Links(0))})
             WaitFor(Function() IO.File.Exists(record) AndAlso IO.File.ReadAllText(record).Trim() <> "", 0.5)

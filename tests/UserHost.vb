@@ -1,17 +1,9 @@
 Imports System.Reflection
 
-' Closes the form before as its user does, clicks the program's hidden buttons, answers its print dialogs
+' Clicks the program's hidden buttons, answers its print dialogs
 ' and finds the PDFs the stand-in printer writes.
 Module UserHost
     Public ReadOnly PdfFolder As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-
-    ' StartForm1 after closing the form of the test before: its FormClosing stops its start-up update
-    ' check, whose Invoke on a form only disposed throws on that thread and ends the test run.
-    Public Function StartAnew(Optional role As String = "") As markov.Form1
-        Dim before = markov.My.MyProject.Forms.m_Form1
-        If before IsNot Nothing AndAlso Not before.IsDisposed Then before.Close()
-        Return StartForm1(role)
-    End Function
 
     ' Raises Click as the button's own OnClick does; PerformClick does nothing on a button that is not shown.
     Public Sub ClickHidden(button As Button)
