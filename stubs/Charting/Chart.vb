@@ -12,6 +12,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Private Shared ReadOnly Palette As Color() = {Color.SteelBlue, Color.DarkOrange, Color.SeaGreen, Color.Goldenrod,
             Color.MediumPurple, Color.Sienna, Color.CadetBlue, Color.OliveDrab, Color.IndianRed, Color.SlateGray}
+        ' Texts the program gives no font are drawn in this one, whatever font the chart takes from its parent.
+        Private Shared ReadOnly PlainFont As New Font("Microsoft Sans Serif", 8)
 
         Public ReadOnly Property ChartAreas As New ChartCollection(Of ChartArea)
         Public ReadOnly Property Legends As New ChartCollection(Of Legend)
@@ -43,7 +45,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Dim r As RectangleF = New RectangleF(6, 4, Width - 12, Height - 10)
             Dim center As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
             For Each t As Title In Titles
-                Dim f As Font = If(t.Font, Font)
+                Dim f As Font = If(t.Font, PlainFont)
                 Dim h As Single = g.MeasureString(t.Text, f, CInt(r.Width)).Height
                 g.DrawString(t.Text, f, Brushes.Black, New RectangleF(r.X, r.Y, r.Width, h), center)
                 r = New RectangleF(r.X, r.Y + h, r.Width, r.Height - h)
@@ -79,13 +81,13 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 For i = 0 To drawn.Count - 1
                     If drawn(i).ChartType <> SeriesChartType.Pie Then items.Add(New KeyValuePair(Of String, Color)(If(drawn(i).LegendText <> "", drawn(i).LegendText, drawn(i).Name), SeriesColor(drawn(i), i)))
                 Next
-                Dim lh As Single = Font.Height + 4
-                Dim widths = items.Select(Function(it) g.MeasureString(it.Key, Font).Width + 18).ToList()
+                Dim lh As Single = PlainFont.Height + 4
+                Dim widths = items.Select(Function(it) g.MeasureString(it.Key, PlainFont).Width + 18).ToList()
                 Dim x As Single = r.X + Math.Max(0, (r.Width - widths.Sum()) / 2)
                 For i = 0 To items.Count - 1
                     If x + widths(i) > r.Right AndAlso x > r.X Then x = r.X : r = New RectangleF(r.X, r.Y + lh, r.Width, r.Height - lh)
                     g.FillRectangle(New SolidBrush(items(i).Value), x, r.Y + 3, 12, lh - 8)
-                    g.DrawString(items(i).Key, Font, Brushes.Black, x + 14, r.Y + 1)
+                    g.DrawString(items(i).Key, PlainFont, Brushes.Black, x + 14, r.Y + 1)
                     x += widths(i)
                 Next
                 r = New RectangleF(r.X, r.Y + lh, r.Width, r.Height - lh)
@@ -96,7 +98,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Dim box As New RectangleF(r.X + (r.Width - d) / 2, r.Y + (r.Height - d) / 2, d, d)
                 Dim sum As Double = slices.Sum(Function(p) p.YValue)
                 Dim angle As Single = -90
-                Dim lf As Font = If(pie.Font, Font)
+                Dim lf As Font = If(pie.Font, PlainFont)
                 For Each p As DataPoint In slices
                     Dim sweep As Single = CSng(p.YValue / sum * 360)
                     g.FillPie(New SolidBrush(p.Color), box.X, box.Y, box.Width, box.Height, angle, sweep)
@@ -124,7 +126,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             End If
             AxisRange(area.AxisY, If(isCat, Math.Min(0, pts.Min(Function(p) p.Y)), pts.Min(Function(p) p.Y)), If(isCat, Math.Max(0, pts.Max(Function(p) p.Y)), pts.Max(Function(p) p.Y)), y0, y1, yStep)
             Dim hAxis As Axis = If(upright, area.AxisY, area.AxisX), vAxis As Axis = If(upright, area.AxisX, area.AxisY)
-            Dim hf As Font = If(hAxis.LabelStyle.Font, Font), vf As Font = If(vAxis.LabelStyle.Font, Font)
+            Dim hf As Font = If(hAxis.LabelStyle.Font, PlainFont), vf As Font = If(vAxis.LabelStyle.Font, PlainFont)
             Dim cats = drawn(0).Points.Select(Function(p) p.AxisLabel).ToList()
             Dim yTexts As New List(Of String), yTicks As New List(Of Double)
             Dim v As Double = Math.Ceiling(y0 / yStep - 0.000001) * yStep
@@ -133,9 +135,9 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             End While
             Dim vTexts As List(Of String) = If(upright, cats, yTexts)
             Dim left As Single = vTexts.Select(Function(t) g.MeasureString(t, vf).Width).DefaultIfEmpty(0).Max() + 6
-            If vAxis.Title <> "" Then left += If(vAxis.TitleFont, Font).Height + 4
+            If vAxis.Title <> "" Then left += If(vAxis.TitleFont, PlainFont).Height + 4
             Dim bottom As Single = hf.Height + 6
-            If hAxis.Title <> "" Then bottom += If(hAxis.TitleFont, Font).Height + 4
+            If hAxis.Title <> "" Then bottom += If(hAxis.TitleFont, PlainFont).Height + 4
             Dim plot As New RectangleF(r.X + left, r.Y + 4, r.Width - left - 14, r.Height - bottom - 4)
             If plot.Width < 10 OrElse plot.Height < 10 Then Return
             If Not area.BackColor.IsEmpty Then g.FillRectangle(New SolidBrush(area.BackColor), plot)
@@ -176,11 +178,11 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                     v += xStep
                 End While
             End If
-            If hAxis.Title <> "" Then g.DrawString(hAxis.Title, If(hAxis.TitleFont, Font), Brushes.Black, plot.X + plot.Width / 2, r.Bottom - If(hAxis.TitleFont, Font).Height / 2, center)
+            If hAxis.Title <> "" Then g.DrawString(hAxis.Title, If(hAxis.TitleFont, PlainFont), Brushes.Black, plot.X + plot.Width / 2, r.Bottom - If(hAxis.TitleFont, PlainFont).Height / 2, center)
             If vAxis.Title <> "" Then
-                g.TranslateTransform(r.X + If(vAxis.TitleFont, Font).Height / 2, plot.Y + plot.Height / 2)
+                g.TranslateTransform(r.X + If(vAxis.TitleFont, PlainFont).Height / 2, plot.Y + plot.Height / 2)
                 g.RotateTransform(-90)
-                g.DrawString(vAxis.Title, If(vAxis.TitleFont, Font), Brushes.Black, 0, 0, center)
+                g.DrawString(vAxis.Title, If(vAxis.TitleFont, PlainFont), Brushes.Black, 0, 0, center)
                 g.ResetTransform()
             End If
 
@@ -189,7 +191,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             For si = 0 To drawn.Count - 1
                 Dim s = drawn(si)
                 Dim color As Color = SeriesColor(s, si)
-                Dim lf As Font = If(s.Font, Font)
+                Dim lf As Font = If(s.Font, PlainFont)
                 If s.ChartType = SeriesChartType.Line OrElse s.ChartType = SeriesChartType.Spline Then
                     Dim line = s.Points.Select(Function(p) map(p.XValue, p.YValue)).ToArray()
                     Using pen As New Pen(color, s.BorderWidth)
