@@ -275,6 +275,8 @@ Partial Public Class Form1
         ' it. Results go into milkParr column L (1 to 3), and column 0 stays unused.
         For L = 1 To 3
             XYdirect(L)
+            ' Incomplete data (XYdirect's message): no fit
+            If Nodata Then Exit Sub
             LactFit.LMNoLinearFit(LactFit.X, LactFit.Y, c, minF, iter, maxFun)
             For k = 0 To UBound(c) ' to fill the parameters
                 milkParr(k, L) = c(k)
@@ -305,19 +307,8 @@ Partial Public Class Form1
         CmdNextRep.Enabled = False
     End Sub
     Private Sub CaptureScreen()
-        ' Copies the client area of GroupBox14 into memoryImage before printing. Both device
-        ' contexts are released at the end because the Graphics objects cannot be used while an
-        ' HDC is held.
-        Dim myGraphics As System.Drawing.Graphics = Me.GroupBox14.CreateGraphics()
-        Dim s As System.Drawing.Size = Me.GroupBox14.Size
-        memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
-        Dim memoryGraphics As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(memoryImage)
-        Dim dc1 As IntPtr = myGraphics.GetHdc
-        Dim dc2 As IntPtr = memoryGraphics.GetHdc
-
-        BitBlt(dc2, 0, 0, Me.GroupBox14.ClientRectangle.Width, Me.GroupBox14.ClientRectangle.Height, dc1, 0, 0, 13369376)
-        myGraphics.ReleaseHdc(dc1)
-        memoryGraphics.ReleaseHdc(dc2)
+        ' Copies the client area of GroupBox14 into memoryImage before printing.
+        memoryImage = New ScreenShot.ScreenCapture().CaptureWindow(Me.GroupBox14.Handle)
     End Sub
     Private Sub CmdPrintPar_Click(sender As System.Object, e As System.EventArgs) Handles CmdPrintPar.Click
         CaptureScreen()
@@ -391,11 +382,12 @@ Partial Public Class Form1
 
     End Sub
 
+    ' The same chains as the sequential branch of run(); the token there is never cancelled.
     Private Function Markov_par_1() As Array
-        Return Nothing
+        Return MarkovChains(PregFact1, repProb1, pregloss, LeaveA, VWP1, cutOffD1, 1, CancellationToken.None)
     End Function
     Private Function Markov_par_2() As Array
-        Return Nothing
+        Return MarkovChains(PregFact2, repProb2, pregLoss2, LeaveA2, VWP2, cutOffD2, 2, CancellationToken.None)
     End Function
 
     Private Sub OnTimedEvent(ByVal source As Object, ByVal e As ElapsedEventArgs)
