@@ -45,7 +45,8 @@ Partial Public Class Form1
         Else
             ReDim Mortal2(LastLact, 751, PregLen + 1)
         End If
-        VolCull1 = 0 : VolCull2 = 0 : InvCull1 = 0 : InvCull2 = 0 : TotMortal1 = 0 : TotMortal2 = 0
+        ' Only this program's tallies start anew, so a sequential run keeps those of program 1.
+        If program = 1 Then VolCull1 = 0 : InvCull1 = 0 : TotMortal1 = 0 Else VolCull2 = 0 : InvCull2 = 0 : TotMortal2 = 0
         SteadyB = False : cnt = 0 : FIN = 0 : flagg = False
 
         ' The loop limit must not exceed the size of tmp5, which stores one value per simulated

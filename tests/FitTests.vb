@@ -1,13 +1,13 @@
 Public Class FitTests
     <Fact>
     Public Sub Next_fits_the_milk_curves_to_the_grid_and_opens_the_reproduction_tab()
-        Dim f = StartForm1("MainAdminLogon")
+        Dim f = StartForm1()
         f.CmdNextRep.PerformClick()
         Assert.True(f.TabPar.TabPages.Contains(f.TabRepro))
         Assert.Equal(24, f.CmbFiSer.Items.Count)
         Assert.Equal(15, f.CmbSecSer2.Items.Count)
-        ' Initialization hands the fitted parameters to MilkBot.
-        f.CmdInit.PerformClick()
+        ' openInvCulling, before each run, hands the fitted parameters of program 1 to MilkBot.
+        f.openInvCulling(1)
         For p As Byte = 1 To 3
             For r = 0 To 13
                 Dim dim_ = CInt(f.GridLact.Item(0, r).Value)

@@ -33,6 +33,9 @@ Public Class RunTests
         Run(f)
         Assert.InRange(NetValue(f, 1), 500, 5000)
         Assert.Equal(NetValue(f, 1), NetValue(f, 2))
+        ' Total culling: program 2's chain does not wipe program 1's tallies.
+        Assert.InRange(CDbl(f.DataCulling(1, 0).Value), 20, 60)
+        Assert.Equal(f.DataCulling(1, 0).Value, f.DataCulling(2, 0).Value)
     End Sub
 
     <Fact>
