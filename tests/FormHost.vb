@@ -24,14 +24,21 @@ Module FormHost
     ' Runs an action while a timer answers each message box it opens with its first button
     ' (OK, Yes), keeping the texts in Messages.
     Public Sub AnswerMessages(action As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+        WhileAnswering(action, Sub(frm)
                                    Dim text = frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                    If text IsNot Nothing Then
                                        Messages.Add(CStr(text.GetValue(frm)))
                                        CType(frm.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), Button())(0).PerformClick()
                                    End If
+                               End Sub)
+    End Sub
+
+    ' Runs an action while a timer hands each open form to answer.
+    Public Sub WhileAnswering(action As Action, answer As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   answer(frm)
                                Next
                            End Sub
         t.Start()

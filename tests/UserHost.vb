@@ -12,18 +12,7 @@ Module UserHost
 
     ' Runs an action while a timer accepts each modal dialog it opens (the print dialog's OK).
     Public Sub AcceptDialogs(action As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If frm.Modal AndAlso frm.AcceptButton IsNot Nothing Then frm.AcceptButton.PerformClick()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-        End Try
+        WhileAnswering(action, Sub(frm) If frm.Modal AndAlso frm.AcceptButton IsNot Nothing Then frm.AcceptButton.PerformClick())
     End Sub
 
     Public Function Pdfs() As String()
