@@ -80,7 +80,7 @@ Partial Public Class Form1
         If DimNu = 0 Then
             MsgBox("There is no data in the datagrid")
             ' Nodata is read and cleared by fitCurve on its next call, which then skips the fit
-            ' once.
+            ' once; CmdNextRep_Click clears it after its own fit.
             Nodata = True
             Exit Sub
         End If
@@ -275,8 +275,6 @@ Partial Public Class Form1
         ' it. Results go into milkParr column L (1 to 3), and column 0 stays unused.
         For L = 1 To 3
             XYdirect(L)
-            ' Incomplete data (XYdirect's message): no fit
-            If Nodata Then Exit Sub
             LactFit.LMNoLinearFit(LactFit.X, LactFit.Y, c, minF, iter, maxFun)
             For k = 0 To UBound(c) ' to fill the parameters
                 milkParr(k, L) = c(k)
@@ -299,6 +297,8 @@ Partial Public Class Form1
         Cursor = Cursors.WaitCursor
         ' The milk curves are fitted before loadRepro runs, and CmdNextRep then stays disabled.
         fitCurve()
+        ' Nodata from this fit must not make the run's fitCurve skip its refit.
+        Nodata = False
         loadRepro()
         lactIsChanged = False
         Me.Cursor = Cursors.Default

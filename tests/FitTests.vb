@@ -17,11 +17,22 @@ Public Class FitTests
     End Sub
 
     <Fact>
-    Public Sub Next_with_an_incomplete_grid_says_so_and_does_not_fit()
+    Public Sub Next_with_an_incomplete_grid_says_so_and_the_run_refits_the_grid_put_right()
         Dim f = StartForm1()
+        Dim good = f.GridLact.Item(2, 5).Value
         f.GridLact.Item(2, 5).Value = 0
         AnswerMessages(Sub() f.CmdNextRep.PerformClick())
         Assert.Contains("The data should be complete", Messages)
-        Assert.False(f.TabPar.TabPages.Contains(f.TabRepro))
+        Assert.True(f.TabPar.TabPages.Contains(f.TabRepro))
+        f.GridLact.Item(2, 5).Value = good
+        ' Sequential, so that Cancel's Abort stops the chain itself and no task outlives the test.
+        f.OptSeq.Checked = True
+        AnswerMessages(Sub() f.CmdRun2.PerformClick())
+        f.CmdCancel.PerformClick()
+        f.openInvCulling(1)
+        For r = 0 To 13
+            Dim dim_ = CInt(f.GridLact.Item(0, r).Value)
+            Assert.InRange(markov.MainModule.MilkBot(2, dim_) - CDbl(f.GridLact.Item(2, r).Value), -4, 4)
+        Next
     End Sub
 End Class
