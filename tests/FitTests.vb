@@ -1,4 +1,12 @@
 Public Class FitTests
+    ' MilkBot of parity p stays within 4 lb of grid column p at each of the 14 test days.
+    Private Sub AssertMilkBotFollowsGrid(f As markov.Form1, p As Byte)
+        For r = 0 To 13
+            Dim dim_ = CInt(f.GridLact.Item(0, r).Value)
+            Assert.InRange(markov.MainModule.MilkBot(p, dim_) - CDbl(f.GridLact.Item(p, r).Value), -4, 4)
+        Next
+    End Sub
+
     <Fact>
     Public Sub Next_fits_the_milk_curves_to_the_grid_and_opens_the_reproduction_tab()
         Dim f = StartForm1()
@@ -9,10 +17,7 @@ Public Class FitTests
         ' openInvCulling, before each run, hands the fitted parameters of program 1 to MilkBot.
         f.openInvCulling(1)
         For p As Byte = 1 To 3
-            For r = 0 To 13
-                Dim dim_ = CInt(f.GridLact.Item(0, r).Value)
-                Assert.InRange(markov.MainModule.MilkBot(p, dim_) - CDbl(f.GridLact.Item(p, r).Value), -4, 4)
-            Next
+            AssertMilkBotFollowsGrid(f, p)
         Next
     End Sub
 
@@ -30,9 +35,6 @@ Public Class FitTests
         AnswerMessages(Sub() f.CmdRun2.PerformClick())
         f.CmdCancel.PerformClick()
         f.openInvCulling(1)
-        For r = 0 To 13
-            Dim dim_ = CInt(f.GridLact.Item(0, r).Value)
-            Assert.InRange(markov.MainModule.MilkBot(2, dim_) - CDbl(f.GridLact.Item(2, r).Value), -4, 4)
-        Next
+        AssertMilkBotFollowsGrid(f, 2)
     End Sub
 End Class
