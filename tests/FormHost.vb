@@ -4,6 +4,16 @@ Imports System.Reflection
 Module FormHost
     Public Messages As New List(Of String)
 
+    ' The forms still open when the test host exits are closed then, so that Mono does not finalize
+    ' their controls after its X11 driver is gone (a crash that fails the run after the summary).
+    Sub New()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                                frm.Close()
+                                                            Next
+                                                        End Sub
+    End Sub
+
     Public Function StartForm1(Optional role As String = "") As markov.Form1
         Dim status As String = IO.Path.Combine(Application.StartupPath, "Status.txt")
         If role = "" Then IO.File.Delete(status) Else IO.File.WriteAllText(status, role)
