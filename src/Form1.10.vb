@@ -322,7 +322,7 @@ Partial Public Class Form1
         'Only visible when the own data check box is checked
         If ChkOwndata.Checked = True AndAlso isPrintable = True Then
             Data21dPR.Visible = True
-            DataRepPR(ReproPerf1.Length)
+            DataRepPR(Math.Max(ReproPerf1.Length, If(ReproPerf2?.Length, 0)))
         End If
 
         DataEconomic.RowHeadersVisible = False

@@ -54,6 +54,8 @@ Partial Public Class Form1
 
             Case 1
                 strPieArr = New String() {"1", "2", "3", "4", "5", "6", "7", "8", "9"}
+                ' One label for each lactation up to LastLact.
+                ReDim Preserve strPieArr(UBound(percArr))
                 ChPregDist.Series(0)("PieLabelStyle") = "Inside"
                 ChPregDist.Series(0)("CollectedThreshold") = "8"
                 ChPregDist.Series(0)("CollectedThresholdUsePercent") = "true"
@@ -61,7 +63,7 @@ Partial Public Class Form1
                 Dim iLact As Integer
                 ' The first lactation under 8% starts the collected slice label. If none is under
                 ' 8%, the label is just ">=".
-                For iLact = 0 To 8
+                For iLact = 0 To UBound(percArr)
                     If percArr(iLact) < 8 Then
                         strPer = iLact + 1
                         Exit For

@@ -79,8 +79,8 @@ Partial Public Class Form1
         Dim i As Integer
         If DimNu = 0 Then
             MsgBox("There is no data in the datagrid")
-            ' Nodata is read and cleared by fitCurve on its next call, which then skips the fit
-            ' once; CmdNextRep_Click clears it after its own fit.
+            ' fitCurve then stops fitting; CmdNextRep_Click clears Nodata after its own fit, or
+            ' fitCurve's next call would skip its fit.
             Nodata = True
             Exit Sub
         End If
@@ -275,6 +275,8 @@ Partial Public Class Form1
         ' it. Results go into milkParr column L (1 to 3), and column 0 stays unused.
         For L = 1 To 3
             XYdirect(L)
+            ' An incomplete parity is not fitted; the run refits once lactValidate passes the grid.
+            If Nodata Then Exit For
             LactFit.LMNoLinearFit(LactFit.X, LactFit.Y, c, minF, iter, maxFun)
             For k = 0 To UBound(c) ' to fill the parameters
                 milkParr(k, L) = c(k)
@@ -449,6 +451,7 @@ Partial Public Class Form1
         End If
         If CDbl(varSeq) = vbCancel Then
             LblStat.Text = "Running aborted"
+            CmdRun2.Enabled = True : CmdCancel.Enabled = False
             Exit Sub
         End If
         ' Result arrays are sized [lactation, DIM 0..LastDIM+1, pregnancy state] and recreated for
@@ -542,6 +545,7 @@ Partial Public Class Form1
     Private Sub CmdPrint_Click(sender As System.Object, e As System.EventArgs) Handles CmdPrint.Click
         Dim Capture As New markov.ScreenShot.ScreenCapture
         Dim img As Image = Capture.CaptureScreen
+        img.Dispose()
         ' Saves only PanelUp to UpperPanel.jpg in desktopPath, replacing any file of that name.
         Capture.CaptureWindowToFile(PanelUp.Handle, desktopPath & "\" & "UpperPanel" & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
     End Sub

@@ -84,6 +84,7 @@ Partial Public Class Form1
     Private Sub CaptureScreenDown()
         Dim myGraphics As Graphics = Me.PanelDown.CreateGraphics()
         Dim s As Size = Me.PanelDown.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         Dim dc1 As IntPtr = myGraphics.GetHdc
@@ -93,6 +94,7 @@ Partial Public Class Form1
         ' while its HDC is held.
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        myGraphics.Dispose() : memoryGraphics.Dispose()
     End Sub
 
 
@@ -113,6 +115,7 @@ Partial Public Class Form1
     Private Sub CmdPrintDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdPrintDown.Click
         Dim screenCapture As New ScreenShot.ScreenCapture
         Dim screenImage As Image = screenCapture.CaptureScreen()
+        screenImage.Dispose()
         ' This writes a JPEG to the desktop and replaces any earlier LowerPanel.jpg.
         screenCapture.CaptureWindowToFile(Me.PanelDown.Handle, desktopPath & "\LowerPanel.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
     End Sub
@@ -208,9 +211,7 @@ Partial Public Class Form1
 
         If My.Computer.Network.IsAvailable Then
 
-            My.Computer.Network.Ping("http://herdplanner.example")
-
-            Return True
+            Return My.Computer.Network.Ping(New Uri("http://herdplanner.example"))
 
         Else
 
@@ -515,9 +516,11 @@ Partial Public Class Form1
 
 
             mysum = sumCheck(HBBFP2.Value, HBAFP2.Value, HBASP2.Value)
-            If mysum > 100 Then
+            If mysum > 100 And HBASP2.Value > 0 Then
 
                 HBASP2.Value = HBASP2.Value - 1
+            ElseIf mysum > 100 Then
+                HBBFP2.Value = HBBFP2.Value - 1
             End If
 
         Else

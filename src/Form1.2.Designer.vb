@@ -134,7 +134,7 @@ Partial Class Form1
         Me.Label71.AutoSize = True
         Me.Label71.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(77, Byte), Integer))
         Me.Label71.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label71.ForeColor = System.Drawing.Color.Transparent
+        Me.Label71.ForeColor = System.Drawing.Color.White
         Me.Label71.Location = New System.Drawing.Point(270, 21)
         Me.Label71.Name = "Label71"
         Me.Label71.Size = New System.Drawing.Size(67, 19)

@@ -144,12 +144,16 @@ Partial Public Class Form1
                 ' Index 0 is unused; the days are 1-based.
                 ReDim FirstAIDist(beforeT1)
                 If beforeT1 < 11 Then
-                    ' With fewer than 11 days, row 10 is the tail of the table, and a quarter of
-                    ' it goes to each of days 3-6 (G = 2 to 5). Example: row 10 = 0.08 adds 0.02
-                    ' to each of those days.
-                    ValueSum = dr2.Tables("Data").Rows(10).Item(2) / 4   ' DIM 0 OF THE DISTRIBUTION ARRAY HAS 'C' VALUE
+                    ' With fewer than 11 days, rows beforeT1 to 10 are the tail of the table, and
+                    ' it is shared evenly by days 3-6 (G = 2 to 5), or by those of them the window
+                    ' holds. Example: beforeT1 = 10 and row 10 = 0.08 add 0.02 to each of those days.
+                    ValueSum = 0
+                    For G = beforeT1 To 10
+                        ValueSum += dr2.Tables("Data").Rows(G).Item(2)   ' DIM 0 OF THE DISTRIBUTION ARRAY HAS 'C' VALUE
+                    Next
+                    ValueSum /= Math.Min(6, beforeT1) - Math.Min(3, beforeT1) + 1
                     For G = 0 To beforeT1 - 1
-                        If G >= 2 And G <= 5 Then
+                        If G >= Math.Min(2, beforeT1 - 1) And G <= 5 Then
                             FirstAIDist(G + 1) = dr2.Tables("Data").Rows(G).Item(2) + ValueSum
                         Else : FirstAIDist(G + 1) = dr2.Tables("Data").Rows(G).Item(2)
                         End If
@@ -280,9 +284,9 @@ Partial Public Class Form1
             If k = WeekDay Then
                 que.Enqueue(day)
             ElseIf k <= 7 Then
-                que.Enqueue(WeekdayName(k))
+                que.Enqueue(WeekdayName(k, False, FirstDayOfWeek.Sunday))
             Else
-                que.Enqueue(WeekdayName(k - 7))
+                que.Enqueue(WeekdayName(k - 7, False, FirstDayOfWeek.Sunday))
             End If
         Next
         ' Each week's seven names are copied in from DIM1sInj on. The copy that would run past
@@ -364,7 +368,7 @@ Partial Public Class Form1
                 ' The open fraction is held unchanged for Int1 - 1 days after the first window.
                 ' Example: Int1 = 3 holds it for 2 days.
                 EndCyclee = EndCyclee + (Int1 - 1)
-                For cab = EndCyclee - (Int1 - 2) To EndCyclee
+                For cab = EndCyclee - (Int1 - 3) To EndCyclee
                     PregDyn(cab, 3) = PregDyn(cab - 1, 3)
                 Next
             End If
@@ -409,7 +413,7 @@ Partial Public Class Form1
                 EndCyclee = EndCyclee + ReproProgDyn1(3)
 
                 EndCyclee = EndCyclee + (Int1 - 1)
-                For cab = EndCyclee - (Int1 - 2) To EndCyclee
+                For cab = EndCyclee - (Int1 - 3) To EndCyclee
                     PregDyn(cab, 3) = PregDyn(cab - 1, 3)
                 Next
             Else
@@ -425,7 +429,7 @@ Partial Public Class Form1
                 Next
 
                 EndCyclee = EndCyclee + ReproProgDyn1(3) : EndCyclee = EndCyclee + (Int1 - 1)
-                For cab = EndCyclee - (Int1 - 2) To EndCyclee
+                For cab = EndCyclee - (Int1 - 3) To EndCyclee
                     PregDyn(cab, 3) = PregDyn(cab - 1, 3)
                 Next
             End If
@@ -743,7 +747,7 @@ Partial Public Class Form1
                         GrFINow = ReproProgHor2(1) : grll2 = ReproProgHor2(2)
                         day = ReproProgDe(cll - Sum2).Substring(0, 3)
                         DayII = ReproProgDe(cll - (Sum2 - ReproProgDyn2(2))).Substring(0, 3)
-                        CountDatetime = DaycostF(day, DOPOv1) : SecDHsum = DaycostF(DayII, DOPOv1)
+                        CountDatetime = DaycostF(day, DOP1) : SecDHsum = DaycostF(DayII, DOP1)
                         Value = Costt(GrFINow) : SecHsum = Costt(grll2)
                         PregTAICost = CountDatetime + Value : VTAISeconD = SecDHsum + SecHsum
                         PregCheckCost(program, RepProg.fstPdiag, PalpCostAcc, 0) : PregCheckCost(program, RepProg.secPdiag, PalpCostAcc, 1)
@@ -766,7 +770,7 @@ Partial Public Class Form1
                             GrFINow = ReversProgC1(0) : grll2 = ReversProgC1(1)
                         Next
                         day = ReproProgDe(cll - Sum2).Substring(0, 3)
-                        CountDatetime = DaycostF(day, DOPOv1) : Value = Costt(GrFINow) : Value += Costt(grll2)
+                        CountDatetime = DaycostF(day, DOP1) : Value = Costt(GrFINow) : Value += Costt(grll2)
                         PregTAICost = CountDatetime + Value
                         PregCheckCost(program, RepProg.fstPdiag, PalpCostAcc, 0) : PregCheckCost(program, RepProg.secPdiag, PalpCostAcc, 1)
                         PregCheckCost(program, RepProg.thdPdaig, PalpCostAcc, 2)
@@ -826,6 +830,8 @@ Partial Public Class Form1
 
         If TypeofSecService.Substring(0, 4) = "Heat" And TypeofFstService.Substring(0, 4) <> "Heat" Then
             DifCosts(program)
+            ' The first service's block has already averaged the check cost, so the mean starts anew.
+            PalpCostAcc = 0 : countService = 0
             ' Days after the hormone schedule (past dayCount) have breeding on heat only.
             For cll = dayCount + 1 To EndCycle2
                 PregCostC(cll) = AllCosts.AICost * PregDyn(cll, 1)

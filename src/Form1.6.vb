@@ -249,7 +249,7 @@ Partial Public Class Form1
     ''' and never disables them.
     ''' </summary>
     Private Sub NDIM1stInj_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NDIM1stInj.LostFocus, NDIM1stInj2.LostFocus
-        If Not CmbFiSer.Text.Substring(0, 4) = "Heat" And Not CmbFiSer.Text.Substring(0, 4) = "Doub" Then
+        If Not CmbFiSer.Text.Substring(0, 4) = "Heat" And Not CmbFiSer.Text.Substring(0, 4) = "Doub" And Not CmbFiSer.Text.Substring(0, 5) = "G-6-G" Then
 
             If NDIM1stInj.Value - NumVWP.Value > 0 Then
                 If Not CmbFiSer.Text.EndsWith("Pick") Then
@@ -257,7 +257,7 @@ Partial Public Class Form1
                 End If
             End If
         End If
-        If Not CmbFiSer2.Text.Substring(0, 4) = "Heat" And Not CmbFiSer2.Text.Substring(0, 4) = "Doub" Then
+        If Not CmbFiSer2.Text.Substring(0, 4) = "Heat" And Not CmbFiSer2.Text.Substring(0, 4) = "Doub" And Not CmbFiSer2.Text.Substring(0, 5) = "G-6-G" Then
             If NDIM1stInj2.Value - NumVWP2.Value > 0 Then
                 If Not CmbFiSer2.Text.EndsWith("Pick") Then
                     HBBFTAI2.Enabled = True

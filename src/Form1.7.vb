@@ -59,7 +59,7 @@ Partial Public Class Form1
             ' The first comma-separated field of version.txt is the version. Any later fields are
             ' ignored.
             Dim product As String = array(0)
-            If Me.ProductVersion < product Then
+            If New Version(Me.ProductVersion) < New Version(product.Trim()) Then
                 MsgBox("FenvoTia$ " & product & " is now available!" & _
                     vbCr & "You can update from About & Help page or status bar.", MsgBoxStyle.Information, "Update")
                 CmdUpdateTool.Enabled = True
@@ -195,8 +195,8 @@ Partial Public Class Form1
         Dim LineEntries() As String
         ' Index 0 of the lactation dimension is never filled because j starts at 1.
         ReDim merryA(9, dimDay, PregLen)
-        streamar = New StreamReader(outputLoc)
         If System.IO.File.Exists(outputLoc) = True Then
+            streamar = New StreamReader(outputLoc)
             LineEntries = System.IO.File.ReadAllLines(outputLoc)
             linarr = LineEntries.Length
             ' These arrays hold one more slot than there are lines. Once every line is consumed,
@@ -229,6 +229,7 @@ Partial Public Class Form1
                     Next
                 Next
             Next j
+            streamar.Close()
         End If
         For j = 1 To 2
             reproDynCalc(CInt(j), True)
@@ -241,7 +242,8 @@ Partial Public Class Form1
 
         RepFact2 = CShort(DIMCut.Value)
 
-        RevNew(merryA, pregchkCost1, resBefChk1, RepCost1, VWP1, RepFact2, CByte(Val(TxtProgram.Text)))
+        ' With own data, Initialization fills the four checks of pregChkCost, as the run's report reads them.
+        RevNew(merryA, If(ChkOwndata.Checked, pregChkCost, pregchkCost1), resBefChk1, RepCost1, VWP1, RepFact2, CByte(Val(TxtProgram.Text)))
 
     End Sub
 

@@ -94,7 +94,8 @@ Partial Public Class Form1
 
             ' Lactations run from highest to lowest so that lactation i picks up the calving cows
             ' of lactation i - 1 before those cows are advanced this day.
-            For i = ActiveLact To 1 Step -1  ' Lactation Loop
+            ' Lactations past LastLact hold no cows: its calvers leave as replacements.
+            For i = Math.Min(ActiveLact, LastLact) To 1 Step -1  ' Lactation Loop
 
                 ' Days open run downward because states are updated in place. Writing to k + 1
                 ' after k + 1 has already been processed moves each cow exactly one day per

@@ -262,17 +262,18 @@ Module MainModule
 
         If PregSt > 222 Then
             'DM Intake (kg/d) = 1.92 + 0.012 X maternal BW (kg)  
-            feedintakeBase = 1.92 + 0.012 * LiveWeight(Lact, daysim, PregSt)
-        End If
-        Select Case Lact
-            Case 1
-                feedintakeBase = 1.1 + 0.015 * weight + 0.2185 * (TotalMilk / 2.2) + 0.000128 * weight * (TotalMilk / 2.2)
-            Case 2
-                feedintakeBase = 1.1 + 0.015 * weight + 0.2185 * (TotalMilk / 2.2) + 0.000128 * weight * (TotalMilk / 2.2)
+            feedintakeBase = 1.92 + 0.012 * weight
+        Else
+            Select Case Lact
+                Case 1
+                    feedintakeBase = 1.1 + 0.015 * weight + 0.2185 * (TotalMilk / 2.2) + 0.000128 * weight * (TotalMilk / 2.2)
+                Case 2
+                    feedintakeBase = 1.1 + 0.015 * weight + 0.2185 * (TotalMilk / 2.2) + 0.000128 * weight * (TotalMilk / 2.2)
 
-            Case Is >= 3
-                feedintakeBase = 1.1 + 0.015 * weight + 0.2185 * (TotalMilk / 2.2) + 0.000128 * weight * (TotalMilk / 2.2)
-        End Select
+                Case Is >= 3
+                    feedintakeBase = 1.1 + 0.015 * weight + 0.2185 * (TotalMilk / 2.2) + 0.000128 * weight * (TotalMilk / 2.2)
+            End Select
+        End If
         Return feedintakeBase * 2.2
     End Function
 #End Region

@@ -116,11 +116,14 @@ Public Class ReproForm
             MaxV = ReproProgDyn1(3)
             ReDim FirstAIDist(MaxV)
             If MaxV < 11 Then
-                ' For windows under 11 days, a quarter of row 10's share is added to each of days
-                ' 3 to 6.
-                AIPOP = ds.Tables("Data").Rows(10).Item(2) / 4
+                ' For windows under 11 days, the share of rows MaxV to 10 is added evenly to days
+                ' 3 to 6, or to those of them the window holds.
+                For I1 = MaxV To 10
+                    AIPOP = AIPOP + ds.Tables("Data").Rows(I1).Item(2)
+                Next
+                AIPOP = AIPOP / (Math.Min(6, MaxV) - Math.Min(3, MaxV) + 1)
                 For I1 = 0 To MaxV - 1
-                    If I1 >= 2 And I1 <= 5 Then
+                    If I1 >= Math.Min(2, MaxV - 1) And I1 <= 5 Then
                         FirstAIDist(I1 + 1) = ds.Tables("Data").Rows(I1).Item(2) + AIPOP
                     Else
                         FirstAIDist(I1 + 1) = ds.Tables("Data").Rows(I1).Item(2)
@@ -202,16 +205,16 @@ Public Class ReproForm
 Secser:
         Dim days1() As String
 10:
-        ' Daypick numbers Sunday as 1, the same as WeekdayName by default, so the queue holds
-        ' seven names starting at the chosen day.
+        ' Daypick numbers Sunday as 1, as WeekdayName does when told Sunday comes first, so the
+        ' queue holds seven names starting at the chosen day.
         Dim j As Byte = Daypick(DayPD)
         For I1 = j To 7 + j - 1
             If I1 = j Then
                 Mdays.Enqueue(DayPD)
             ElseIf I1 <= 7 Then
-                Mdays.Enqueue(WeekdayName(I1))
+                Mdays.Enqueue(WeekdayName(I1, False, FirstDayOfWeek.Sunday))
             Else
-                Mdays.Enqueue(WeekdayName(I1 - 7))
+                Mdays.Enqueue(WeekdayName(I1 - 7, False, FirstDayOfWeek.Sunday))
             End If
         Next I1
         ' The week is stamped every 7 days from DIM1sInj. The copy that would pass index 750
@@ -276,7 +279,7 @@ Secser:
                     ' The last program steps (int1 - 1 days) carry the uninseminated fraction
                     ' forward unchanged, since nobody is bred then.
                     MaxDays = MaxDays + (int1 - 1)
-                    For I1 = MaxDays - (int1 - 2) To MaxDays
+                    For I1 = MaxDays - (int1 - 3) To MaxDays
                         PregDyn(I1, 3) = PregDyn(I1 - 1, 3)
                     Next
                 End If
@@ -631,7 +634,7 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
                 DataRepDyn.Item(3, I1).Value = Round(repro(I1, 3), 4) * 100 & " %"
             End If
             AccumulAI = AccumulAI + Round(repro(I1, 4), 4)
-            DataRepDyn(10, I1).Value = Round(AccumulAI, 4) * 100
+            DataRepDyn("Accum %", I1).Value = Round(AccumulAI, 4) * 100
             DataRepDyn.Item(4, I1).Value = Round(repro(I1, 4), 4) * 100 & " %"
             DataRepDyn.Item(5, I1).Value = ho(I1)
             DataRepDyn.Item(6, I1).Value = days(I1)
@@ -878,11 +881,11 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
     Private Sub NDIM1stInj_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NDIM1stInj.LostFocus
         If CmbFiSer.Text.Substring(0, 4) <> "Heat" Then
             ' Same rule as the program change: no heat breeding before TAI unless the first
-            ' injection comes after VWP.
+            ' injection comes after VWP, and never for G-6-G and Double programs.
             If NDIM1stInj.Value - NumVWP.Value <= 0 Then
                 Me.HBBFTAI.Value = 0.0
                 Me.HBBFTAI.Enabled = False
-            ElseIf NDIM1stInj.Value - NumVWP.Value > 0 Then
+            ElseIf NDIM1stInj.Value - NumVWP.Value > 0 And CmbFiSer.Text.Substring(0, 5) <> "G-6-G" And CmbFiSer.Text.Substring(0, 5) <> "Doubl" Then
                 Me.HBBFTAI.Value = 80
                 Me.HBBFTAI.Enabled = True
             End If
@@ -890,7 +893,7 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
     End Sub
 
     Private Sub CmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdPrint.Click
-        DataGridViewPrinter.StartPrint(DataHdays, False, True, "Reproductive Dynamics", "Comment Goes Here")
+        DataGridViewPrinter.StartPrint(DataRepDyn, False, True, "Reproductive Dynamics", "Comment Goes Here")
     End Sub
 
     

@@ -31,7 +31,7 @@ Public Class frmUpdater
             ' As in checkVersion, the first comma-separated field of version.txt is the version.
             LblAvailable.Text = myWeb.DownloadString(linkAddress & "version.txt").Split(",")(0)
             TxtNotes.Text = myWeb.DownloadString(linkAddress & "PatchNotes.txt")
-            CmdUpdate.Enabled = Me.ProductVersion < LblAvailable.Text
+            CmdUpdate.Enabled = New Version(Me.ProductVersion) < New Version(LblAvailable.Text.Trim())
         Catch ex As Exception
             LblAvailable.Text = "not available"
             TxtNotes.Text = ex.Message

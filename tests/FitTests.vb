@@ -29,6 +29,8 @@ Public Class FitTests
         AnswerMessages(Sub() f.CmdNextRep.PerformClick())
         Assert.Contains("The data should be complete", Messages)
         Assert.True(f.TabPar.TabPages.Contains(f.TabRepro))
+        ' No curve is fitted to the incomplete parity.
+        Assert.Equal(0.0F, f.milkParr(0, 2))
         f.GridLact.Item(2, 5).Value = good
         ' Sequential, so that Cancel's Abort stops the chain itself and no task outlives the test.
         f.OptSeq.Checked = True

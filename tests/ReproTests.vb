@@ -59,5 +59,15 @@ Public Class ReproTests
         Assert.Equal(60, f.HBBFP1.Value)
         f.ChkCherryPick.Checked = False
         Assert.False(f.GrpCherry.Visible)
+        ' The alternative's after-share raised past 100 while its last share is 0 takes the rest
+        ' from its share before.
+        f.CmbFiSer2.SelectedIndex = 20
+        f.NDIM1stInj2.Value = f.NumVWP2.Value + 10
+        f.ChkCherryPick.Checked = True
+        Assert.True(f.PanChB2.Enabled)
+        f.HBASP2.Value = 0
+        f.HBAFP2.Value = 101 - f.HBBFP2.Value
+        Assert.Equal(100, f.HBBFP2.Value + f.HBAFP2.Value + f.HBASP2.Value)
+        Assert.Equal(0, f.HBASP2.Value)
     End Sub
 End Class

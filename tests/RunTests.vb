@@ -38,6 +38,39 @@ Public Class RunTests
         Assert.Equal(f.DataCulling(1, 0).Value, f.DataCulling(2, 0).Value)
     End Sub
 
+    ' The chain holds no cows past the last lactation: its calvers leave as replacements.
+    <Fact>
+    Public Sub A_herd_kept_to_three_lactations_runs_to_its_results()
+        Dim f = StartForm1("MainAdminLogon")
+        f.CmdNextRep.PerformClick()
+        f.Txtlastlac.Text = "3"
+        f.OptSeq.Checked = True
+        Run(f)
+        Assert.InRange(NetValue(f, 1), 500, 5000)
+        Assert.Equal(NetValue(f, 1), NetValue(f, 2))
+    End Sub
+
+    ' Past 222 days pregnant the Galligan equation feeds a dry cow by her weight alone:
+    ' 1.92 kg plus 1.2% of her weight in kg, whatever milk was priced before.
+    <Fact>
+    Public Sub Galligan_intake_of_a_dry_cow_rests_on_her_weight()
+        Dim keep = (markov.MainModule.DMIEQ, markov.MainModule.INP, markov.MainModule.TotalMilk)
+        Try
+            markov.MainModule.DMIEQ = "Galigan"
+            markov.MainModule.INP.BW = 1500
+            markov.MainModule.INP.DryFeed = 1
+            Dim kg = CDbl(markov.MainModule.LiveWeight(2, 300, 250)) / 2.2
+            For Each milk In {0, 80}
+                markov.MainModule.TotalMilk = milk
+                Assert.Equal((1.92 + 0.012 * kg) * 2.2, markov.MainModule.FeedCost(2, 300, 250), 3)
+            Next
+        Finally
+            markov.MainModule.DMIEQ = keep.Item1
+            markov.MainModule.INP = keep.Item2
+            markov.MainModule.TotalMilk = keep.Item3
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Cancel_stops_a_running_simulation()
         Dim f = StartForm1()

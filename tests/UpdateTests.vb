@@ -52,6 +52,18 @@ Public Class UpdateTests
             Assert.Equal("Version 9.9.9 notes", u.TxtNotes.Text)
             Assert.True(u.CmdUpdate.Enabled)
             u.Close()
+            ' The installed version, written with a line end, is no update.
+            IO.File.WriteAllText(IO.Path.Combine(site, "version.txt"), f.ProductVersion & vbLf)
+            AnswerMessages(Sub()
+                               f = StartForm1()
+                               Dim check = CType(GetType(markov.Form1).GetField("checkThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Threading.Thread)
+                               WaitFor(Function() Not check.IsAlive, 0.5)
+                           End Sub)
+            Assert.False(f.CmdUpdateTool.Enabled)
+            Assert.DoesNotContain(Messages, Function(m) m.Contains("is now available"))
+            u = OpenUpdater(f)
+            Assert.False(u.CmdUpdate.Enabled)
+            u.Close()
         Finally
             markov.MainModule.linkAddress = oldLink
             Process.Start("sh", "-c ""kill -TERM " & server.Id & """").WaitForExit()
