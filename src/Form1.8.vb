@@ -22,19 +22,19 @@ Partial Public Class Form1
         ' Days open go up to 751 because every transition writes to k + 1 with k up to 750.
         ' Lactation index 0 is not used and lactations run 1 to LastLact, so LastLact must not
         ' exceed 9.
-        Dim StateProb(9, 751, 282) As Double    'Probability of a cow to be in state i during time t
-        Dim tmp5(20000) As Double   'collects the total number of cows in the herd
+        Dim StateProb(9, 751, PregLen) As Double    'Probability of a cow to be in state i during time t
+        Dim entryByDay(20000) As Double   'the cows entering each day, StateProb(1, 1, 0)
         ' Index 283 (PregLen + 1) holds extra buckets: cows leaving from the last calving state,
         ' and calving cows that leave instead of starting the next lactation.
-        Dim FinalState(9, 751, 283) As Double  'cows leaving the herd in each state
-        Dim RevisedStateS(9, 751, 282) As Double    'cows who aborted
+        Dim FinalState(9, 751, PregLen + 1) As Double  'cows leaving the herd in each state
+        Dim RevisedStateS(9, 751, PregLen) As Double    'cows who aborted
         Dim total As Double     'Keeps track of total cows in the herd
         Dim NewTot As Double
         Dim TransProb As Double  'keeps track of state probabilities
         Dim k As Integer        'equivalent to state in the state probability
         Dim lp As Integer       'day of pregnancy
         Dim i As Integer        'lactation
-        Dim cnt1, sdsds, g As Integer
+        Dim cnt1, cycleLen, g As Integer
         Dim extractor As Byte
         Dim ActiveLact As Byte  'number of lactations reached so far
         Dim flagg As Boolean    'indicate the last lactation
@@ -49,7 +49,7 @@ Partial Public Class Form1
         If program = 1 Then VolCull1 = 0 : InvCull1 = 0 : TotMortal1 = 0 Else VolCull2 = 0 : InvCull2 = 0 : TotMortal2 = 0
         SteadyB = False : cnt = 0 : FIN = 0 : flagg = False
 
-        ' The loop limit must not exceed the size of tmp5, which stores one value per simulated
+        ' The loop limit must not exceed the size of entryByDay, which stores one value per simulated
         ' day.
         For j = 1 To 20000      ' 20000 is an arbitrary number
 
@@ -63,24 +63,24 @@ Partial Public Class Form1
             FIN = 0
             ' Shortest length of one lactation cycle, used to decide how many lactations can hold
             ' cows so far. Example: vwp 60 gives 342, so days 342 to 683 reach lactation 2.
-            sdsds = vwp + PregLen
+            cycleLen = vwp + PregLen
 
             Select Case j
-                Case sdsds To sdsds * 2 - 1
+                Case cycleLen To cycleLen * 2 - 1
                     ActiveLact = 2
-                Case sdsds * 2 To sdsds * 3 - 1
+                Case cycleLen * 2 To cycleLen * 3 - 1
                     ActiveLact = 3
-                Case sdsds * 3 To sdsds * 4 - 1
+                Case cycleLen * 3 To cycleLen * 4 - 1
                     ActiveLact = 4
-                Case sdsds * 4 To sdsds * 5 - 1
+                Case cycleLen * 4 To cycleLen * 5 - 1
                     ActiveLact = 5
-                Case sdsds * 5 To sdsds * 6 - 1
+                Case cycleLen * 5 To cycleLen * 6 - 1
                     ActiveLact = 6
-                Case sdsds * 6 To sdsds * 7 - 1
+                Case cycleLen * 6 To cycleLen * 7 - 1
                     ActiveLact = 7
-                Case sdsds * 7 To sdsds * 8 - 1
+                Case cycleLen * 7 To cycleLen * 8 - 1
                     ActiveLact = 8
-                Case Is >= sdsds * 8
+                Case Is >= cycleLen * 8
                     ActiveLact = 9
                     g = 750
                 Case Else
@@ -106,7 +106,7 @@ Partial Public Class Form1
                         ' In the last lactation, calving cows cannot start a new lactation. They
                         ' are collected as leavers and come back as replacements.
                         If lp = PregLen And i = LastLact Then      'Last state for old cows
-                            FinalState(LastLact, 751, 283) = FinalState(LastLact, 751, 283) + StateProb(LastLact, k, PregLen)
+                            FinalState(LastLact, 751, PregLen + 1) = FinalState(LastLact, 751, PregLen + 1) + StateProb(LastLact, k, PregLen)
                             Continue For
                         ElseIf StateProb(i, k, lp) = 0 Then
                             Continue For
@@ -177,7 +177,7 @@ Partial Public Class Form1
                     ' 200 gives days 342 to 482.
                     cnt1 = RepCull + PregLen
                     If cnt1 > 750 Then cnt1 = 750
-                    For m = sdsds To cnt1
+                    For m = cycleLen To cnt1
                         StateProb(i, 1, 0) = StateProb(i, 1, 0) + StateProb(i - 1, m, PregLen) * (1 - LeaveP(i, PregLen))
                         FinalState(i - 1, 1, lp) = FinalState(i - 1, 1, lp) + StateProb(i - 1, m, PregLen) * LeaveP(i, PregLen)
                     Next
@@ -187,24 +187,18 @@ Partial Public Class Form1
                     StateProb(1, 1, 0) = 0
                     For FinalLact = 1 To LastLact       'Add all cows leaving the herd as replacements
                         For a = 1 To 751
-                            For b = 0 To 283
+                            For b = 0 To PregLen + 1
                                 StateProb(1, 1, 0) = StateProb(1, 1, 0) + FinalState(FinalLact, a, b)
                             Next
                         Next
                     Next
 
-                    StateProb(1, 1, 0) = StateProb(1, 1, 0)
-
-                    If i <> LastLact Then
-                        StateProb(1, 1, 0) = StateProb(1, 1, 0)
-                    End If
-
                     If program = 1 Then
-                        lastvcull1 = FinalState(LastLact, 751, 283)     'Last state cows reaching the final day
-                    Else : Lastvcull2 = FinalState(LastLact, 751, 283)
+                        lastvcull1 = FinalState(LastLact, 751, PregLen + 1)     'Last state cows reaching the final day
+                    Else : Lastvcull2 = FinalState(LastLact, 751, PregLen + 1)
                     End If
 
-                    FinalState(LastLact, 751, 283) = 0      'Clear the array element
+                    FinalState(LastLact, 751, PregLen + 1) = 0      'Clear the array element
                     ' The starting herd is injected only on the first day; after that the
                     ' population changes only by redistribution.
                     If j = 1 Then StateProb(1, 1, 0) = StateProb(1, 1, 0) + StartCows
@@ -240,7 +234,7 @@ Partial Public Class Form1
             Next
 
             'Statement to enforce steadiness
-            If j > 30 AndAlso j >= sdsds * (LastLact + 1) And NewTot = 0 AndAlso StateProb(1, 1, 0) - tmp5(j - 30) <= 0.0000000001 Then
+            If j > 30 AndAlso j >= cycleLen * (LastLact + 1) And NewTot = 0 AndAlso StateProb(1, 1, 0) - entryByDay(j - 30) <= 0.0000000001 Then
                 ' bptime is never reset, so steadiness is declared after RunAfter qualifying days
                 ' in total, not necessarily consecutive. A day qualifies when all lactations have
                 ' had time to fill, no row exceeds the entry state, and the entry state has not
@@ -254,7 +248,7 @@ Partial Public Class Form1
                         End If
                         For lct = 1 To LastLact
                             For d = 1 To 750
-                                For P = 0 To 283
+                                For P = 0 To PregLen + 1
                                     ' Leaving with probability 1 counts as voluntary culling; any
                                     ' other leaving counts as involuntary, with deaths summed
                                     ' alongside.
@@ -285,10 +279,10 @@ Partial Public Class Form1
 
             ' Stores the daily entry value so that the 30-day lookback in the steadiness test can
             ' read it.
-            tmp5(j) = StateProb(1, 1, 0)    'To control the loop (Steady state) and print the results
+            entryByDay(j) = StateProb(1, 1, 0)    'To control the loop (Steady state) and print the results
             TransProb = 0
             If j > 12 Then
-                TransProb = StateProb(1, 1, 0) - tmp5(j - 12)    'Checking the records within last 12 days
+                TransProb = StateProb(1, 1, 0) - entryByDay(j - 12)    'Checking the records within last 12 days
                 NewTot = StateProb(1, 1, 0)
             End If
 
@@ -380,15 +374,15 @@ Partial Public Class Form1
         Dim TotalMilk, FeedingCost As Double 'to store total milk revenue and total feed costs
         Dim TotNetRevL1, TotNetRevL2 As Double 'to store total net revenue before and after day 120 of pregnancy
         Dim termCost, CullValA, CullValP As Double 'to store reproduction costs and the values of open and pregnant cows leaving the herd
-        Dim pR, dum4 As Single
+        Dim pR, leaveVal As Single
         Dim strmin2 As StreamWriter
         Dim fnm As String
         Progress.Style = ProgressBarStyle.Marquee
 
-        Dim RevisT(9, 750, 282) As Single    'Used to store the results with different culling and inventory variables
-        Dim pA(9, 282) As Double
-        Dim NetRevT1(9, 750, 282), NetRevT2(9, 750, 282), Revis(9, 750, 282) As Double 'to store the expected revenues
-        Dim MilkRevDaily(9, 750, 282), feedCostdaily(9, 750, 282) As Single  'To save daily milk revenue and feeding cost
+        Dim RevisT(9, 750, PregLen) As Single    'Used to store the results with different culling and inventory variables
+        Dim pA(9, PregLen) As Double
+        Dim NetRevT1(9, 750, PregLen), NetRevT2(9, 750, PregLen), Revis(9, 750, PregLen) As Double 'to store the expected revenues
+        Dim MilkRevDaily(9, 750, PregLen), feedCostdaily(9, 750, PregLen) As Single  'To save daily milk revenue and feeding cost
 
         'Create a text file for printability
         If isPrintable Then
@@ -396,7 +390,7 @@ Partial Public Class Form1
             strmin2 = File.CreateText(fnm)
         End If
 
-        Tmilk1 = 0 : Tmilk2 = 0 : Tmilk3 = 0 : CullValA = 0 : CullValP = 0 : TotNetRevL1 = 0 : TotNetRevL2 = 0 : termCost = 0 : pR = 0 : dum4 = 0
+        Tmilk1 = 0 : Tmilk2 = 0 : Tmilk3 = 0 : CullValA = 0 : CullValP = 0 : TotNetRevL1 = 0 : TotNetRevL2 = 0 : termCost = 0 : pR = 0 : leaveVal = 0
 
         'Set the entire elements in an array with 0
         Array.Clear(pA, 0, pA.Length)
@@ -481,8 +475,8 @@ Partial Public Class Form1
                         ' Value of an open cow leaving: the cull share earns salvage by weight
                         ' plus a calf, minus a heifer; the death share gets only the calf minus
                         ' the heifer.
-                        dum4 = CULLA(i, k) * (INP.salvageVal * LiveWeight(i, k, PC, True) - INP.Pheifer + INP.calf) + (MortalArrA(i, k) * (INP.calf - INP.Pheifer))
-                        CullValA = CullValA + dum4 * stateprob(i, k, 0)
+                        leaveVal = CULLA(i, k) * (INP.salvageVal * LiveWeight(i, k, PC, True) - INP.Pheifer + INP.calf) + (MortalArrA(i, k) * (INP.calf - INP.Pheifer))
+                        CullValA = CullValA + leaveVal * stateprob(i, k, 0)
                     End If
                     If PC <> 0 Then
                         pA(i, PC) = CullP(i, PC) * (INP.salvageVal * LiveWeight(i, k, PC, True) - INP.Pheifer + INP.calf) + (MortalArrP(i, PC) * (INP.calf - INP.Pheifer))
@@ -491,14 +485,14 @@ Partial Public Class Form1
 
                     ' The calving state adds the value of the calf born.
                     If PC = PregLen Then        'at calving considers all values
-                        RevisT(i, k, PC) = NetRev(i, k, PC, False) + INP.calf + (pR + pA(i, PC) + dum4)
+                        RevisT(i, k, PC) = NetRev(i, k, PC, False) + INP.calf + (pR + pA(i, PC) + leaveVal)
                     ElseIf PC > 120 Then
-                        RevisT(i, k, PC) = NetRev(i, k, PC, False) + (pR + pA(i, PC) + dum4)
-                    Else : RevisT(i, k, PC) = NetRev(i, k, PC, False) + (pR + pA(i, PC) + dum4)
+                        RevisT(i, k, PC) = NetRev(i, k, PC, False) + (pR + pA(i, PC) + leaveVal)
+                    Else : RevisT(i, k, PC) = NetRev(i, k, PC, False) + (pR + pA(i, PC) + leaveVal)
                     End If
-                    ' pR and dum4 are per-state values, so they must not carry over to the next
-                    ' state. This also keeps dum4 at zero for pregnant states.
-                    pR = 0 : dum4 = 0
+                    ' pR and leaveVal are per-state values, so they must not carry over to the next
+                    ' state. This also keeps leaveVal at zero for pregnant states.
+                    pR = 0 : leaveVal = 0
 
                     If isPrintable Then
                         strmin2.WriteLine(i & "," & k & "," & PC & "," & RevisT(i, k, PC))
@@ -520,17 +514,9 @@ Partial Public Class Form1
 
         Heifers(stateprob)      'call heifer function
 
-        If program = 1 Then
-            DatagHeifer(stateprob, program)
-        Else
-            DatagHeifer(stateprob, program)
-        End If
+        DatagHeifer(stateprob, program)
 
-        If program = 1 Then
-            EcoNetValues(stateprob, termCost, CullValA, CullValP, TotNetRevL1, TotNetRevL2, TotalMilk, FeedingCost, vwp, program)
-        Else
-            EcoNetValues(stateprob, termCost, CullValA, CullValP, TotNetRevL1, TotNetRevL2, TotalMilk, FeedingCost, vwp, program)
-        End If
+        EcoNetValues(stateprob, termCost, CullValA, CullValP, TotNetRevL1, TotNetRevL2, TotalMilk, FeedingCost, vwp, program)
 
         If isPrintable Then
             dailyprint(program, MilkRevDaily, feedCostdaily)
@@ -574,7 +560,7 @@ Partial Public Class Form1
     Public Sub value(ByVal rev(,,) As Single, ByVal vwp As Integer, ByVal program As Byte)
         Dim print1, print2 As StreamWriter
         Dim pfnm, ofnm As String
-        Dim tot9 As Single
+        Dim earlyOpenTotal As Single
         Dim Revis(,), Revis2(,) As Single
         Dim st, st2 As Integer
         Dim lct As Byte
@@ -619,14 +605,14 @@ Partial Public Class Form1
         st2 = st
 
         For lct = 1 To LastLact
-            tot9 = 0
+            earlyOpenTotal = 0
             For f = 1 To vwp + 1
-                tot9 = tot9 + rev(lct, f, 0)
+                earlyOpenTotal = earlyOpenTotal + rev(lct, f, 0)
             Next
             ' Each open day's value adds the total of the open days up to vwp + 1, which is
-            ' computed once per lactation as tot9.
+            ' computed once per lactation as earlyOpenTotal.
             Do While st2 < 750
-                Revis2(lct, st) = Revis2(lct, st) + (rev(lct, st, 0) + tot9)
+                Revis2(lct, st) = Revis2(lct, st) + (rev(lct, st, 0) + earlyOpenTotal)
                 st = st + 1
                 st2 = st2 + 1
                 st = st2
@@ -652,7 +638,7 @@ Partial Public Class Form1
     ''' Writes, per lactation and day, the sum of pregnancy states along a diagonal starting at that
     ''' day.
     ''' </summary>
-    Public Sub PregProp(ByRef Ststs(,,) As Double, ByVal vwp As Integer, ByVal program As Byte)
+    Public Sub PregProp(ByRef stateprob(,,) As Double, ByVal vwp As Integer, ByVal program As Byte)
         Dim print1 As StreamWriter
         Dim pfnm As String
         Dim st, st2 As Integer
@@ -669,11 +655,11 @@ Partial Public Class Form1
 
         For lct = 1 To LastLact
 
-            ' Sums Ststs(st2 + lm − 1, lm). Example: vwp 60 gives Ststs(60, 1) + Ststs(61, 2) + …
-            ' + Ststs(341, 282). The bound of 430 keeps the indices within 750.
+            ' Sums stateprob(st2 + lm − 1, lm). Example: vwp 60 gives stateprob(60, 1) + stateprob(61, 2) + …
+            ' + stateprob(341, 282). The bound of 430 keeps the indices within 750.
             Do While st2 < 430
                 For lm = 1 To PregLen
-                    Revis(lct, st2) = Revis(lct, st2) + Ststs(lct, st, lm)
+                    Revis(lct, st2) = Revis(lct, st2) + stateprob(lct, st, lm)
                     st = st + 1
                 Next
                 st2 = st2 + 1
