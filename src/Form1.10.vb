@@ -10,28 +10,26 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub EcoNetValues(ByVal statprob(,,) As Double, ByVal repro As Double, ByVal cullo As Double, ByVal cullp As Double,
                              ByVal IOFCo As Double, ByVal IOFCP As Double, ByVal MilkRev As Single, ByVal FeedC As Single, ByVal vwp As Integer, ByVal program As Byte)
-        Dim i, j, k, ColNo, ColCount, RowCount As Integer
-        Dim AvgPDL, DIMtot, CDF, TotaliNParity, TotalParity As Double
-        Dim ParityDist(LastLact - 1), RealLactPerc(1), LactDist(1), LifeRev, LastObserved, HerdPerc As Single
-        ' NetReturns is indexed by days pregnant k, so PregLen must not exceed 282 or the loop
-        ' runs past the end of the array.
-        Dim NetReturns(282) As Double
-        Dim CostEstrus, CostEstrus2, Expr2, Expr1, ActCost, ActCost2, LifeCost, LifeCost2 As Single
-        Dim TotalPregRepSupply As Double
+        Dim i, j, k, progRealVWP, ColCount, RowCount As Integer
+        Dim AvgPDL, DIMtot, LactTotal, TotalNetValue, TotalParity As Double
+        Dim ParityDist(LastLact - 1), PregDistPerc(1), LactDist(1), LifeRev, PregShare, HerdPerc As Single
+        Dim PregDayProb(PregLen) As Double
+        Dim CostEstrus, CostEstrus2, PCI1, PCI2, ActCost, ActCost2, LifeCost, LifeCost2 As Single
+        Dim LactShare As Double
 
         HerdPerc = HS / 100
         Dim FirstLact As Integer = 1
 
         'calculate average physiological days open from the state probability matrix
         '--------------------------------------------------------
-        CDF = 0
+        LactTotal = 0
 
         'Net Return Values
         For i = FirstLact To LastLact
             For j = 1 To 750 'For each day in milk
                 For k = 0 To PregLen 'for each day pregnant
-                    CDF += statprob(i, j, k)
-                    NetReturns(k) += statprob(i, j, k)
+                    LactTotal += statprob(i, j, k)
+                    PregDayProb(k) += statprob(i, j, k)
 
                     'only consider non-pergnant/resynch state
                     If k = 1 Then
@@ -43,35 +41,35 @@ Partial Public Class Form1
                     If k < 222 Then
                         ' The share and the DIM-weighted sum of states with fewer than 222 days
                         ' pregnant give the average DIM shown at the end.
-                        TotalPregRepSupply += statprob(i, j, k)
+                        LactShare += statprob(i, j, k)
                         DIMtot += statprob(i, j, k) * j
                     End If
 
-                    If k > 35 Then LastObserved += statprob(i, j, k)
+                    If k > 35 Then PregShare += statprob(i, j, k)
                 Next
             Next
 
-            ' CDF holds only this lactation's total, because it is reset at the end of each pass.
+            ' LactTotal holds only this lactation's total, because it is reset at the end of each pass.
             ' ParityDist is zero-based, so lactation i goes to slot i - 1.
-            ParityDist(i - 1) = CDF
-            TotalParity += CDF
+            ParityDist(i - 1) = LactTotal
+            TotalParity += LactTotal
 
             'base numbers
-            CDF = 0
+            LactTotal = 0
 
         Next
 
         DataEconomic.Font = New Font("Arial", 11, FontStyle.Bold)
 
         'Herd & Pregnancy Distributions
-        RealLactPerc(0) = LastObserved
+        PregDistPerc(0) = PregShare
         ' Complement of the k > 35 share. This only holds when statprob is in percent and sums to
         ' 100 over all states.
-        RealLactPerc(1) = 100 - LastObserved
+        PregDistPerc(1) = 100 - PregShare
 
-        LactDist(0) = TotalPregRepSupply
+        LactDist(0) = LactShare
         ' Same complement rule for the k < 222 share.
-        LactDist(1) = 100 - TotalPregRepSupply
+        LactDist(1) = 100 - LactShare
 
         If program = 1 Then
             DataEconomic.Columns.Clear()
@@ -90,56 +88,56 @@ Partial Public Class Form1
         End If
 
         If program = 1 Then
-            ColNo = RealVWP1
+            progRealVWP = RealVWP1
         Else
-            ColNo = RealVWP2
+            progRealVWP = RealVWP2
         End If
 
         'calculate repro performance
         If program = 1 Then
-            If ColNo = 0 Then
+            If progRealVWP = 0 Then
                 ' With no effective VWP the adjusted rate is left out, so the array holds 50d PR,
                 ' DO and PCI. Otherwise it holds 50d PR, adjusted PR, DO and PCI.
                 ReDim ReproPerf1(2)
-                ReproPerf1(0) = PregRate(statprob, 50, program, False)
+                ReproPerf1(0) = PregRate(statprob, INDVWP, program, False)
                 ' Probability-weighted average days in milk of the k = 1 state. If no probability
-                ' sits in that state, NetReturns(1) is zero and the Double division gives NaN or
+                ' sits in that state, PregDayProb(1) is zero and the Double division gives NaN or
                 ' infinity rather than an error.
-                ReproPerf1(1) = System.Math.Round(AvgPDL / NetReturns(1), 0)
+                ReproPerf1(1) = System.Math.Round(AvgPDL / PregDayProb(1), 0)
                 ' Calving interval in months is days open plus 282, over 30. Example: 100 days
                 ' open gives (100 + 282) / 30 = 12.73.
-                ReproPerf1(2) = System.Math.Round((AvgPDL / NetReturns(1) + 282) / 30, 2)
+                ReproPerf1(2) = System.Math.Round((AvgPDL / PregDayProb(1) + PregLen) / 30, 2)
                 ' Kept so the heat detection and activity costs below are spread over this
                 ' program's calving interval.
-                Expr2 = ReproPerf1(2)
+                PCI1 = ReproPerf1(2)
 
             Else
                 'Normal CODE ####################################################################################################
                 ReDim ReproPerf1(3)
-                ReproPerf1(0) = PregRate(statprob, 50, program, False)
+                ReproPerf1(0) = PregRate(statprob, INDVWP, program, False)
                 ReproPerf1(1) = PregRate(statprob, vwp, program, True)
-                ReproPerf1(2) = System.Math.Round(AvgPDL / NetReturns(1), 0)
-                ReproPerf1(3) = System.Math.Round((AvgPDL / NetReturns(1) + 282) / 30, 2)
-                Expr2 = ReproPerf1(3)
+                ReproPerf1(2) = System.Math.Round(AvgPDL / PregDayProb(1), 0)
+                ReproPerf1(3) = System.Math.Round((AvgPDL / PregDayProb(1) + PregLen) / 30, 2)
+                PCI1 = ReproPerf1(3)
 
             End If
         Else
-            If ColNo = 0 Then
+            If progRealVWP = 0 Then
                 'REAL CODE ####################################################################################################
                 ReDim ReproPerf2(2)
-                ReproPerf2(0) = PregRate(statprob, 50, program, False)
-                ReproPerf2(1) = System.Math.Round(AvgPDL / NetReturns(1), 0)
-                ReproPerf2(2) = System.Math.Round((AvgPDL / NetReturns(1) + 282) / 30, 2)
-                Expr1 = ReproPerf2(2)
+                ReproPerf2(0) = PregRate(statprob, INDVWP, program, False)
+                ReproPerf2(1) = System.Math.Round(AvgPDL / PregDayProb(1), 0)
+                ReproPerf2(2) = System.Math.Round((AvgPDL / PregDayProb(1) + PregLen) / 30, 2)
+                PCI2 = ReproPerf2(2)
 
             Else
                 'NORMAL CODE ####################################################################################################
                 ReDim ReproPerf2(3)
-                ReproPerf2(0) = PregRate(statprob, 50, program, False)
+                ReproPerf2(0) = PregRate(statprob, INDVWP, program, False)
                 ReproPerf2(1) = PregRate(statprob, vwp, program, True)
-                ReproPerf2(2) = System.Math.Round(AvgPDL / NetReturns(1), 0)
-                ReproPerf2(3) = System.Math.Round((AvgPDL / NetReturns(1) + 282) / 30, 2)
-                Expr1 = ReproPerf2(3)
+                ReproPerf2(2) = System.Math.Round(AvgPDL / PregDayProb(1), 0)
+                ReproPerf2(3) = System.Math.Round((AvgPDL / PregDayProb(1) + PregLen) / 30, 2)
+                PCI2 = ReproPerf2(3)
             End If
 
 
@@ -203,7 +201,7 @@ Partial Public Class Form1
 
             ' Divides by HS times the k < 222 share times 12 over the calving interval. Example:
             ' HS = 100, a share of 80 and 12.73 months give 100 * 0.8 * 12 / 12.73 = 75.4.
-            CostEstrus = CostEstrus / (HS * (TotalPregRepSupply / 100) * 12 / Expr2)
+            CostEstrus = CostEstrus / (HS * (LactShare / 100) * 12 / PCI1)
 
             ActCost = ActSysCst.Value + (ActMonit.Value * ActMnCst.Value)
 
@@ -218,7 +216,7 @@ Partial Public Class Form1
                 ' ActLifeExp cancels out, so this is the maintenance value spread over 365 days.
                 LifeCost = (ActMaint.Value * ActLifeExp.Value) / (365 * ActLifeExp.Value)
 
-                ActCost = ((ActCost + LifeCost) / (HS * (TotalPregRepSupply / 100) * 12 / Expr2))
+                ActCost = ((ActCost + LifeCost) / (HS * (LactShare / 100) * 12 / PCI1))
             End If
 
             ' Scaled by 100 to match the units of repro, which is divided by 100 again below.
@@ -228,7 +226,7 @@ Partial Public Class Form1
             repro -= (CostEstrus + ActCost)
 
             'Current
-            LifeRev = (NetReturns(PregLen) - INP.StillBirth) * 0.533 * INP.Male + (NetReturns(PregLen) - INP.StillBirth) * 0.467 * INP.Female
+            LifeRev = (PregDayProb(PregLen) - INP.StillBirth) * 0.533 * INP.Male + (PregDayProb(PregLen) - INP.StillBirth) * 0.467 * INP.Female
 
             ' Each component becomes a yearly value: divide by 100, multiply by 365, round to one
             ' decimal. Example: 4 gives 4 / 100 * 365 = 14.6.
@@ -238,26 +236,26 @@ Partial Public Class Form1
             LifeRev = System.Math.Round((LifeRev / 100) * 365, 1)
 
             'Current
-            TotaliNParity = System.Math.Round((IOFCo + IOFCP + repro + cullo + cullp + LifeRev), 1)
-            netRevarr(0) = TotaliNParity
+            TotalNetValue = System.Math.Round((IOFCo + IOFCP + repro + cullo + cullp + LifeRev), 1)
+            netRevarr(0) = TotalNetValue
 
-            DataEconomic(1, 0).Value = Format((TotaliNParity), "##,##.0") 'Net Value $/cow/y
+            DataEconomic(1, 0).Value = Format((TotalNetValue), "##,##.0") 'Net Value $/cow/y
             DataEconomic(1, 1).Value = Format(IOFCo + IOFCP, "##,##.0") 'IOFC $/cow/y
             DataEconomic(1, 2).Value = Format(cullo + cullp, "##,##.0") 'Replacement Cost $/cow/y
             DataEconomic(1, 3).Value = Format(repro, "##,##.0") 'Repro Cost $/cow/y
             DataEconomic(1, 4).Value = Format(LifeRev, "##,##.0") 'Calf Value $/cow/y
             'Data Gridview Chart
-            PregChart(ChPregDist1, RealLactPerc, program, 0)
+            PregChart(ChPregDist1, PregDistPerc, program, 0)
             PregChart(ChParity1, ParityDist, program, 1)
             PregChart(ChLact1, LactDist, program, 2)
 
             ' If no state has k < 222 this divides by zero and shows NaN or infinity.
-            TxtAvgDIM1.Text = "Average DIM " & Math.Round(DIMtot / TotalPregRepSupply, 0)
+            TxtAvgDIM1.Text = "Average DIM " & Math.Round(DIMtot / LactShare, 0)
         Else
 
             CostEstrus2 = (EstDetLab2.Value * labHo2.Value * HeatDetCst2.Value)
 
-            CostEstrus2 = CostEstrus2 / (HS * (TotalPregRepSupply / 100) * 12 / Expr1)
+            CostEstrus2 = CostEstrus2 / (HS * (LactShare / 100) * 12 / PCI2)
 
             ActCost2 = ActSysCst2.Value + (ActMonit2.Value * ActMnCst2.Value)
 
@@ -269,7 +267,7 @@ Partial Public Class Form1
 
                 LifeCost2 = (ActMaint2.Value * ActLifeExp2.Value) / (365 * ActLifeExp2.Value)
 
-                ActCost2 = ((ActCost2 + LifeCost2) / (HS * (TotalPregRepSupply / 100) * 12 / Expr1))
+                ActCost2 = ((ActCost2 + LifeCost2) / (HS * (LactShare / 100) * 12 / PCI2))
 
             End If
 
@@ -279,7 +277,7 @@ Partial Public Class Form1
             repro -= (CostEstrus2 + ActCost2)
 
             'Alternative
-            LifeRev = (NetReturns(PregLen) - INP.StillBirth) * 0.533 * INP.Male + (NetReturns(PregLen) - INP.StillBirth) * 0.467 * INP.Female
+            LifeRev = (PregDayProb(PregLen) - INP.StillBirth) * 0.533 * INP.Male + (PregDayProb(PregLen) - INP.StillBirth) * 0.467 * INP.Female
 
             repro = (System.Math.Round((repro / 100) * 365, 1)) : IOFCo = (System.Math.Round((IOFCo / 100) * 365, 1))
             IOFCP = (System.Math.Round((IOFCP / 100) * 365, 1)) : cullo = (System.Math.Round((cullo / 100) * 365, 1))
@@ -287,10 +285,10 @@ Partial Public Class Form1
             LifeRev = System.Math.Round((LifeRev / 100) * 365, 1)
 
             'Alternative
-            TotaliNParity = System.Math.Round((IOFCo + IOFCP + repro + cullo + cullp + LifeRev), 1)
-            netRevarr(1) = TotaliNParity
+            TotalNetValue = System.Math.Round((IOFCo + IOFCP + repro + cullo + cullp + LifeRev), 1)
+            netRevarr(1) = TotalNetValue
 
-            DataEconomic(2, 0).Value = Format((TotaliNParity), "##,##.0") 'Net Value $/cow/y
+            DataEconomic(2, 0).Value = Format((TotalNetValue), "##,##.0") 'Net Value $/cow/y
             DataEconomic(2, 1).Value = Format(IOFCo + IOFCP, "##,##.0") 'IOFC $/cow/y
             DataEconomic(2, 2).Value = Format(cullo + cullp, "##,##.0") 'Replacement Cost $/cow/y
             DataEconomic(2, 3).Value = Format(repro, "##,##.0") 'Repro Cost $/cow/y
@@ -305,13 +303,13 @@ Partial Public Class Form1
             DataEconomic(3, 4).Value = Format(Math.Round((DataEconomic(2, 4).Value - DataEconomic(1, 4).Value), 1), "##,##.0") 'Diff Calf Value
             'Data Gridview Chart
 
-            PregChart(ChPregDist2, RealLactPerc, program, 0)
+            PregChart(ChPregDist2, PregDistPerc, program, 0)
             PregChart(Chparity2, ParityDist, program, 1)
             PregChart(ChLact2, LactDist, program, 2)
 
             EcoChart(netRevarr)
 
-            TxtAvgDIM2.Text = "Average DIM " & Math.Round(DIMtot / TotalPregRepSupply, 0)
+            TxtAvgDIM2.Text = "Average DIM " & Math.Round(DIMtot / LactShare, 0)
 
             ' The per-cow difference in net value times HS gives the whole-herd difference.
             LblProfit.Text = Format(Math.Round((((DataEconomic(2, 0).Value) - (DataEconomic(1, 0).Value)) * HS), 2), "$##,##")

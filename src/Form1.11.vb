@@ -4,9 +4,6 @@ Imports System.Data.OleDb
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ' Pregnancy lengths
-    ' Last Lactation
-
 #Region "Program Graphs"
     ''' <summary>
     ''' distType 0 and 2 need at least two values in percArr, and distType 1 needs nine. Points(1)
@@ -77,7 +74,7 @@ Partial Public Class Form1
                 strPieArr = New String() {"Lact", "Dry"}
         End Select
 
-        ChPregDist.Series(0).Points.DataBindXY(CType(strPieArr, System.Collections.IEnumerable), CType(percArr, System.Collections.IEnumerable))
+        ChPregDist.Series(0).Points.DataBindXY(strPieArr, percArr)
         ChPregDist.Series(0).Points(0).Color = Color.FromArgb(192, 80, 77)
         ChPregDist.Series(0).Points(1).Color = Color.FromArgb(55, 96, 145)
         ChPregDist.Series(0).IsValueShownAsLabel = True
@@ -110,7 +107,7 @@ Partial Public Class Form1
         ChartEco.Series(0).BorderWidth = 2
 
         Dim strArr() As String = {"Current", "Alternative"}
-        ChartEco.Series(0).Points.DataBindXY(CType(strArr, System.Collections.IEnumerable), CType(ecArr, System.Collections.IEnumerable))
+        ChartEco.Series(0).Points.DataBindXY(strArr, ecArr)
         ChartEco.Series(0).Points(0).Color = Color.FromArgb(192, 80, 77)
         ChartEco.Series(0).Points(1).Color = Color.FromArgb(55, 96, 145)
         ChartEco.Series(0).LabelFormat = "$##,##0"
@@ -152,14 +149,14 @@ Partial Public Class Form1
         Dim strperf() As String
         ' ReproPerfDiff must hold one value per label: 3 when len is 3, otherwise 4.
         If len = 3 Then
-            strperf = New String() {"(" & CByte(50).ToString & "dVWP) 21d-PR, %", "DO (d)", "PCI (mo)"}
+            strperf = New String() {"(" & INDVWP.ToString & "dVWP) 21d-PR, %", "DO (d)", "PCI (mo)"}
             strperform = strperf
         Else
-            strperf = New String() {"(" & CByte(50).ToString & "dVWP)21d-PR, (%)", "Adj. 21d-PR (%)", "DO (d)", "PCI (mo)"}
+            strperf = New String() {"(" & INDVWP.ToString & "dVWP)21d-PR, (%)", "Adj. 21d-PR (%)", "DO (d)", "PCI (mo)"}
             strperform = strperf
         End If
 
-        ChRepro.Series(0).Points.DataBindXY(CType(strperform, System.Collections.IEnumerable), CType(ReproPerfDiff, System.Collections.IEnumerable))
+        ChRepro.Series(0).Points.DataBindXY(strperform, ReproPerfDiff)
         ChRepro.Series(0).IsValueShownAsLabel = True
         ChRepro.Series(0).LabelFormat = "0"
         ChRepro.Series(0).Font = New Font("Arial", 9, FontStyle.Bold)
@@ -177,27 +174,27 @@ Partial Public Class Form1
     Private Function PregRate(ByVal stateprobs(,,) As Double, ByVal vwp As Integer, ByVal program As Byte, Optional ByVal vwpch As Boolean = False) As Double
         Dim numer As Single
         Dim denom As Single
-        Dim start As Integer
+        Dim cutOff As Integer
         Dim RealVWP As Integer
 
         If program = 1 Then
-            start = cutOffD1
+            cutOff = cutOffD1
             RealVWP = RealVWP1
         Else
-            start = cutOffD2
+            cutOff = cutOffD2
             RealVWP = RealVWP2
         End If
 
         If vwpch = False Then
             ' Runs for parity 1 only.
             For parities As Integer = 1 To 1
-                For day As Integer = vwp To start Step 21
+                For day As Integer = vwp To cutOff Step 21
                     denom += stateprobs(parities, day, 0)
                 Next
             Next
 
             For parities As Integer = 1 To 1
-                For day As Integer = vwp + 35 To start + 35
+                For day As Integer = vwp + 35 To cutOff + 35
                     numer += stateprobs(parities, day, 35)
                 Next
             Next
@@ -205,14 +202,14 @@ Partial Public Class Form1
         Else
 
             For parities As Integer = 1 To 1
-                For day As Integer = RealVWP - 1 To start Step 21
+                For day As Integer = RealVWP - 1 To cutOff Step 21
                     denom += stateprobs(parities, day, 0)
                 Next
             Next
 
 
             For parities As Integer = 1 To 1
-                For day As Integer = RealVWP + 34 To start + 35
+                For day As Integer = RealVWP + 34 To cutOff + 35
                     numer += stateprobs(parities, day, 35)
                 Next
             Next
@@ -229,8 +226,8 @@ Partial Public Class Form1
     ''' </summary>
     Sub Heifers(ByVal stateprob(,,) As Double)
         ' For Heifers
-        Dim dim2 As Double
-        Dim count As Integer
+        Dim freshCows As Double
+        Dim stateKind As Integer
         Dim ds As New Data.DataSet
         Dim daTran As OleDbDataAdapter
         Dim TranH(1000) As Double
@@ -261,12 +258,12 @@ Partial Public Class Form1
 
         ' Sums day 1, state 0 over every lactation, which is the cows that have just calved.
         For h = 1 To LastLact
-            dim2 += stateprob(h, 1, 0)
+            freshCows += stateprob(h, 1, 0)
         Next
         strpregH = CType((1 - INP.StillBirth), String)
         ' strpregH turns back into a Double for this multiplication. The whole entry cohort starts
         ' in stage 1, open.
-        xh(1, 0) = dim2 * (strpregH * 0.467)
+        xh(1, 0) = freshCows * (strpregH * 0.467)
 
         For dim1 = 1 To 1000
             For d = 0 To PregLen
@@ -283,18 +280,18 @@ Partial Public Class Form1
                 End If
 
                 If d <> 0 And xh(dim1, d) <> 0 Then
-                    count = 2
+                    stateKind = 2
                 ElseIf d = 0 And xh(dim1, d) <> 0 Then
-                    count = 1
+                    stateKind = 1
                 End If
 
                 ' Open heifers that survive (1 - TranH) either stay open or reach day 1 with share
                 ' Ageh. Pregnant heifers that survive move one day forward. Both go to the next
                 ' stage, and xh has 1002 rows so dim1 + 1 = 1001 fits.
-                If count = 1 Then
+                If stateKind = 1 Then
                     xh(dim1 + 1, 0) = (xh(dim1, 0) * (1 - TranH(dim1))) * (1 - Ageh(dim1))
                     xh(dim1 + 1, 1) = (xh(dim1, 0) * (1 - TranH(dim1))) * Ageh(dim1)
-                ElseIf count = 2 Then
+                ElseIf stateKind = 2 Then
                     xh(dim1 + 1, d + 1) = xh(dim1, d) * (1 - TranH(dim1))
                 End If
 
@@ -307,7 +304,7 @@ Partial Public Class Form1
                     preg(dim1 + 1, d) = xh(dim1, 0) * TranH(dim1)
                 End If
                 ' Reset so a later zero cell cannot reuse the previous day's branch.
-                count = 0
+                stateKind = 0
 vv:         Next
 
             If isPrintable = True Then
@@ -319,7 +316,6 @@ vv:         Next
                 End If
             End If
         Next
-        Exit Sub
 
     End Sub
 
@@ -353,17 +349,17 @@ vv:         Next
         Dim name, RstFile, StatesFile, FHTFile As String
         Dim objWriterpr As System.IO.StreamWriter
         Dim objWriterSt As System.IO.StreamWriter
-        Dim writeheader As Boolean
+        Dim statesFileExists As Boolean
         RstFile = starpath & Path.DirectorySeparatorChar & "Result.txt"
         StatesFile = starpath & Path.DirectorySeparatorChar & "States.txt"
         FHTFile = starpath & Path.DirectorySeparatorChar & "FHT.txt"
         ' If States.txt already exists, its state list is taken as written, and only the
         ' probabilities file is produced.
         If IO.File.Exists(StatesFile) = True Then
-            writeheader = True
+            statesFileExists = True
         Else
             objWriterSt = System.IO.File.CreateText(StatesFile)
-            writeheader = False
+            statesFileExists = False
         End If
         lac = 0
         Dim test As Double
@@ -388,9 +384,7 @@ vv:         Next
                         GoTo zz
                     End If
 
-                    If days > RepCull + PregLen And state1 = 0 Then
-                    End If
-                    If writeheader = False Then
+                    If statesFileExists = False Then
                         objWriterSt.Write(lact & "," & days & "," & state1)
                         objWriterSt.WriteLine()
                     End If
@@ -408,8 +402,7 @@ zz:             Next
         Next
 
         test = 0
-        test = 0
-        If writeheader = False Then
+        If statesFileExists = False Then
             objWriterSt.Close()
         End If
 
@@ -436,8 +429,6 @@ zz:             Next
                         GoTo zz
                     End If
 
-                    If (days > RepCull + PregLen And state = 0) Then
-                    End If
 
                     If Abort(lact, days, state) > 0 Then
                         objWriterAbo.Write(lact & "," & days & "," & state & "," & Abort(lact, days, state))
