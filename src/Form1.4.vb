@@ -16,7 +16,7 @@ Partial Public Class Form1
         Dim titleFi(), titleFi2() As String
         Dim titleSec(), titleSec2() As String
         Dim exDays(6), exDays2(6) As String
-        Dim erroC As Integer
+        Dim readRowCount As Integer
         Dim cherryPick As Integer
         Dim plusChe As Integer
 
@@ -37,7 +37,7 @@ Partial Public Class Form1
         numOfRowSec = ds.Tables("Data").Rows(0).Item(3)
 
         'Try th seeCHerryPickingtrigger 
-        erroC = numOfRowFi
+        readRowCount = numOfRowFi
         ' A first count of exactly 20 adds four extra slots, giving 24 entries in the first series
         ' lists.
         If numOfRowFi = 20 Then
@@ -56,8 +56,8 @@ Partial Public Class Form1
         Next
 
         plusChe = 0
-        ' erroC keeps the count as read, because numOfRowFi has already been raised by cherryPick.
-        If erroC = 20 Then
+        ' readRowCount keeps the count as read, because numOfRowFi has already been raised by cherryPick.
+        If readRowCount = 20 Then
             For i As Integer = numOfRowFi - cherryPick To (numOfRowFi - 1)
                 ' Slots 20 to 23 reuse the names of rows 0 to 3 with "+CherryPick" appended.
                 titleFi(i) = titleFi(plusChe) + "+CherryPick"

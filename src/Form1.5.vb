@@ -10,9 +10,8 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub reproDynCalc(ByVal program As Integer, ByVal withPrint As Boolean)
 
-        Dim diffCost As Single
+        Dim pregSum As Single
         Dim PregTAICost, Preg As Single
-        Dim CheckTime As String
         Dim firstHead As Short
 
         Dim SumValueC As Single
@@ -30,7 +29,7 @@ Partial Public Class Form1
         Dim ValueSum As Single
         Dim NoPregSum As Single
         Dim cnt1 As Short
-        Dim CntInsem As Boolean
+        Dim noHeatBeforeTAI As Boolean
         Dim EnDay As Short
         Dim da As OleDbDataAdapter
 
@@ -55,7 +54,7 @@ Partial Public Class Form1
         openn("Repro") 'opens it
 
         Dim AIday1 As Short
-        Dim EprotDay As Boolean
+        Dim walkEnded As Boolean
         Dim HneedDay(750) As String
         Dim DOP1(0 To 7) As Single
         Dim DOPOv1(0 To 7) As Single
@@ -68,10 +67,9 @@ Partial Public Class Form1
         Dim PalpCostAcc As Single
         Dim countService As Integer
         Dim nextTAIDay As Short
-        Dim firstHeadProp As Integer
         Dim m As Short
         Dim VTAISeconD, SecDHsum, SecHsum As Single
-        Dim GrFINow, grll2, DayII As String
+        Dim secHormone1, secHormone2, DayII As String
         Dim CntSec As Integer
         Dim HDaysInpProgram As Integer
         Dim afterFirstBreedDay, afterSecBreedDayDay As Short
@@ -82,17 +80,15 @@ Partial Public Class Form1
 
         '------------------------errase old array input--------------------------
         Dim PregCostC(750) As Single
-        Dim next1 As System.Collections.IEnumerator
         Dim Value As Single
-        Dim exsts1, exsts2, ReversProgC1() As String
-        Dim CountDatetime As Single
+        Dim dayHormone, dayName, hormonePair() As String
+        Dim weekdayCost As Single
         Dim ReproProgDe(750) As String
 
         '---------------------change day name in different language-----------------
         Dim que As New System.Collections.Queue(7)
-        next1 = que.GetEnumerator
         Dim TypeofFstService, TypeofSecService As String
-        CntInsem = False
+        noHeatBeforeTAI = False
         If program = 1 Then
             TypeofFstService = CmbFiSer.Text
             TypeofSecService = CmbSecSer.Text
@@ -122,24 +118,20 @@ Partial Public Class Form1
             Else
                 HDaysInpProgram = 1
             End If
-            If program = 1 Then
-                RepProg.DIM1stTAI = RepProg.DIM1sInj + Sum1
-            Else
-                RepProg.DIM1stTAI = RepProg.DIM1sInj + Sum1
-            End If
+            RepProg.DIM1stTAI = RepProg.DIM1sInj + Sum1
             ' The "$" names a worksheet. Column 2 feeds the first-service distribution and column
             ' 5 the second.
             Dim query As String = "select * from [ED-Dist$]"
             da = New OleDbDataAdapter(query, cn)
             da.Fill(dr2, "Data")
-            CntInsem = False
+            noHeatBeforeTAI = False
             ' Heat breeding is allowed, but the first injection does not come after the VWP, so
-            ' there is no heat window before TAI. CntInsem sends this case down the
+            ' there is no heat window before TAI. noHeatBeforeTAI sends this case down the
             ' table-distribution path.
             If HDaysInpProgram = 1 And (RepProg.DIM1sInj - RepProg.VWP) <= 0 Then
-                CntInsem = True
+                noHeatBeforeTAI = True
             End If
-            If (HDaysInpProgram = 0 Or CntInsem) And TypeofFstService.EndsWith("Pick") = False Then
+            If (HDaysInpProgram = 0 Or noHeatBeforeTAI) And TypeofFstService.EndsWith("Pick") = False Then
                 beforeT1 = ReproProgDyn1(3)
                 ' Index 0 is unused; the days are 1-based.
                 ReDim FirstAIDist(beforeT1)
@@ -328,7 +320,7 @@ Partial Public Class Form1
                 PregDyn(cc + 1, 3) = PregDyn(cc, 3) - (PregDyn(cc, 2) + PregDyn(cc, 4))
                 NoPregSum += PregDyn(cc, 2)
             Next
-        ElseIf (HDaysInpProgram = 0 Or CntInsem) And TypeofFstService.EndsWith("Pick") = False Then
+        ElseIf (HDaysInpProgram = 0 Or noHeatBeforeTAI) And TypeofFstService.EndsWith("Pick") = False Then
             EnDay = 0
             PregDyn(RepProg.DIM1sInj + ReproProgDyn1(2) + 1, 3) = 1
             ' With no heat breeding before TAI, days 1 to VWP are marked fully open, and the
@@ -347,9 +339,9 @@ Partial Public Class Form1
             End If
 
             ' This runs after the assignment above, so any VWP other than 50 replaces that value.
-            If program = 1 And (RepProg.VWP <> 50) Then
+            If program = 1 And (RepProg.VWP <> INDVWP) Then
                 RealVWP1 = RepProg.VWP  'holds the real vwp value before heat start
-            ElseIf program = 2 And (RepProg.VWP <> 50) Then
+            ElseIf program = 2 And (RepProg.VWP <> INDVWP) Then
                 RealVWP2 = RepProg.VWP
             End If
             For bty = CntAfter2 To EndCyclee
@@ -364,7 +356,7 @@ Partial Public Class Form1
                 NoPregSum += PregDyn(bty, 2)
             Next
 
-            If RepProg.HBBFTAI <> 0 And Not CntInsem Then
+            If RepProg.HBBFTAI <> 0 And Not noHeatBeforeTAI Then
                 ' The open fraction is held unchanged for Int1 - 1 days after the first window.
                 ' Example: Int1 = 3 holds it for 2 days.
                 EndCyclee = EndCyclee + (Int1 - 1)
@@ -549,14 +541,14 @@ Partial Public Class Form1
 
         CountSchecH = 1
         firstHead = 0
-        EprotDay = False
+        walkEnded = False
 
         If TypeofFstService.Substring(0, 4) <> "Heat" Then
             ' Walks the hormone schedule, adding each step's interval to dayCount and storing that
             ' step's hormone in HneedDay. The first step is offset by DIM1sInj. After CntP1 steps,
             ' the second schedule restarts at step 1, with its first step offset by nibiDays -
             ' (Int2 - 1).
-            Do While dayCount < EndCycle2 And Not EprotDay
+            Do While dayCount < EndCycle2 And Not walkEnded
                 If CountSchecH = 1 And Not fistAfterProgrammeBreed Then
                     dayCount += ReproProgDyn1(CountSchecH) + RepProg.DIM1sInj
                 ElseIf Not fistAfterProgrammeBreed Then
@@ -588,7 +580,7 @@ Partial Public Class Form1
                     ' With a heat-based second service, the walk stops the first time a schedule
                     ' runs out.
                     If TypeofSecService.Substring(0, 4) = "Heat" Then
-                        EprotDay = True
+                        walkEnded = True
                     End If
                     fistAfterProgrammeBreed = True : CountSchecH = 1
                 End If
@@ -648,7 +640,6 @@ Partial Public Class Form1
             ' and other days per cow bred on heat. Example: DIM1stTAI 72 and nibiDays 35 give TAI
             ' charges on days 72, 107, 142 and so on.
             If ChkDCost.Checked = True Then
-                nextTAIDay = 0
                 nextTAIDay = RepProg.DIM1stTAI + nibiDays
                 For cll = RepProg.VWP To EndCycle2
                     If cll = RepProg.DIM1stTAI Then
@@ -661,37 +652,36 @@ Partial Public Class Form1
                     End If
                 Next
             Else
-                firstHeadProp = Math.Min(RepProg.DIM1sInj, RepProg.VWP)
-                For cll = firstHeadProp To EndCycle2
-                    exsts1 = HneedDay(cll)
+                For cll = Math.Min(RepProg.DIM1sInj, RepProg.VWP) To EndCycle2
+                    dayHormone = HneedDay(cll)
                     Try
-                        ' Days without a name throw here, and the catch leaves exsts2 holding the
+                        ' Days without a name throw here, and the catch leaves dayName holding the
                         ' previous day's name.
-                        exsts2 = ReproProgDe(cll).Substring(0, 3)
+                        dayName = ReproProgDe(cll).Substring(0, 3)
                     Catch ex As Exception
                     End Try
-                    If exsts1 = "" Then
+                    If dayHormone = "" Then
                     Else
                         ' Entries of up to 4 characters are a single hormone code. Longer ones are
                         ' "A+B" pairs and must contain a "+", and only the first two parts are
                         ' costed.
-                        If exsts1.Length <= 4 Then
-                            Value = Costt(exsts1)
+                        If dayHormone.Length <= 4 Then
+                            Value = Costt(dayHormone)
                         Else
-                            ReversProgC1 = exsts1.Split("+")
-                            For cab = 0 To ReversProgC1.GetUpperBound(0)
-                                Hormone1 = ReversProgC1(0) : Hormone2 = ReversProgC1(1)
+                            hormonePair = dayHormone.Split("+")
+                            For cab = 0 To hormonePair.GetUpperBound(0)
+                                Hormone1 = hormonePair(0) : Hormone2 = hormonePair(1)
                             Next
                             Value += Costt(Hormone1)
                             Value += Costt(Hormone2)
                         End If
-                        CountDatetime = DaycostF(exsts2, DOP1)
+                        weekdayCost = DaycostF(dayName, DOP1)
                         ' Up to the end of the first schedule every cow is treated. After that,
                         ' the cost scales with the open fraction.
                         If cll <= (RepProg.DIM1sInj + ReproProgDyn1(2)) Then
-                            PregCostC(cll) = Value + CountDatetime
+                            PregCostC(cll) = Value + weekdayCost
                         Else
-                            PregCostC(cll) = (Value * PregDyn(cll, 3)) + (CountDatetime * PregDyn(cll, 3))
+                            PregCostC(cll) = (Value * PregDyn(cll, 3)) + (weekdayCost * PregDyn(cll, 3))
                         End If
                         ' Value accumulates with += in the pair branch, so it is reset for the
                         ' next day.
@@ -715,18 +705,18 @@ Partial Public Class Form1
                     ' third, both injection days are costed, and the second one is stored in m and
                     ' VTAISeconD.
                     If ReproProgHor2(2) = "P" Or ReproProgHor2(1) = "P" Then
-                        ExactDayV1 = nibiDays - (Int2 - 1) : CheckTime = ReproProgHor2(1) : day = ReproProgDe(cll - Sum2).Substring(0, 3)
-                        CountDatetime = DaycostF(day, DOP1) : Value = Costt(CheckTime)
+                        ExactDayV1 = nibiDays - (Int2 - 1) : day = ReproProgDe(cll - Sum2).Substring(0, 3)
+                        weekdayCost = DaycostF(day, DOP1) : Value = Costt(ReproProgHor2(1))
 
                         If program = 1 Then
                             ' Only the exact text "YES" adds the pregnancy TAI cost.
                             If ChkGestCost.Text = "YES" Then
-                                PregTAICost = CountDatetime + Value
+                                PregTAICost = weekdayCost + Value
                             Else
                                 PregTAICost = 0
                             End If
                         ElseIf ChkGestCost2.Text = "YES" Then
-                            PregTAICost = CountDatetime + Value
+                            PregTAICost = weekdayCost + Value
                         Else
                             PregTAICost = 0
                         End If
@@ -744,12 +734,12 @@ Partial Public Class Form1
                         End If
                     ElseIf ReproProgHor2(3) = "P" Then
                         ExactDayV1 = nibiDays - (Int2 - 1) : m = ExactDayV1 + ReproProgDyn2(2)
-                        GrFINow = ReproProgHor2(1) : grll2 = ReproProgHor2(2)
+                        secHormone1 = ReproProgHor2(1) : secHormone2 = ReproProgHor2(2)
                         day = ReproProgDe(cll - Sum2).Substring(0, 3)
                         DayII = ReproProgDe(cll - (Sum2 - ReproProgDyn2(2))).Substring(0, 3)
-                        CountDatetime = DaycostF(day, DOP1) : SecDHsum = DaycostF(DayII, DOP1)
-                        Value = Costt(GrFINow) : SecHsum = Costt(grll2)
-                        PregTAICost = CountDatetime + Value : VTAISeconD = SecDHsum + SecHsum
+                        weekdayCost = DaycostF(day, DOP1) : SecDHsum = DaycostF(DayII, DOP1)
+                        Value = Costt(secHormone1) : SecHsum = Costt(secHormone2)
+                        PregTAICost = weekdayCost + Value : VTAISeconD = SecDHsum + SecHsum
                         PregCheckCost(program, RepProg.fstPdiag, PalpCostAcc, 0) : PregCheckCost(program, RepProg.secPdiag, PalpCostAcc, 1)
                         PregCheckCost(program, RepProg.thdPdaig, PalpCostAcc, 2)
                         If withPrint And program = 1 Then
@@ -764,14 +754,14 @@ Partial Public Class Form1
                 Else
                     If ReproProgHor2(2) = "P" Then
                         ExactDayV1 = nibiDays - (Int2 - 1)
-                        GrFINow = ReproProgHor2(1)
-                        ReversProgC1 = GrFINow.Split("+")
-                        For cab = 0 To ReversProgC1.GetUpperBound(0)
-                            GrFINow = ReversProgC1(0) : grll2 = ReversProgC1(1)
+                        secHormone1 = ReproProgHor2(1)
+                        hormonePair = secHormone1.Split("+")
+                        For cab = 0 To hormonePair.GetUpperBound(0)
+                            secHormone1 = hormonePair(0) : secHormone2 = hormonePair(1)
                         Next
                         day = ReproProgDe(cll - Sum2).Substring(0, 3)
-                        CountDatetime = DaycostF(day, DOP1) : Value = Costt(GrFINow) : Value += Costt(grll2)
-                        PregTAICost = CountDatetime + Value
+                        weekdayCost = DaycostF(day, DOP1) : Value = Costt(secHormone1) : Value += Costt(secHormone2)
+                        PregTAICost = weekdayCost + Value
                         PregCheckCost(program, RepProg.fstPdiag, PalpCostAcc, 0) : PregCheckCost(program, RepProg.secPdiag, PalpCostAcc, 1)
                         PregCheckCost(program, RepProg.thdPdaig, PalpCostAcc, 2)
                         If withPrint And program = 1 Then
@@ -909,7 +899,7 @@ Partial Public Class Form1
             Survival(SurvivalCurve1, SurvivalCurve2, DIMCut.Value, DIMCut2.Value)
         End If
         For cll = 1 To 750
-            diffCost += PregDyn(cll, 4)
+            pregSum += PregDyn(cll, 4)
         Next
 
     End Sub

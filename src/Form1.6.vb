@@ -64,17 +64,17 @@ Partial Public Class Form1
     ''' Writes the same check day into slot 0 and the same cost into slot 1 for all nine rows 1 to
     ''' 9.
     ''' </summary>
-    Sub PregCheckCost(ByVal program As Integer, ByVal checkDay As Integer, ByVal dayCost As Single, ByVal secIndex As Integer)
+    Sub PregCheckCost(ByVal program As Integer, ByVal checkDay As Integer, ByVal dayCost As Single, ByVal checkIndex As Integer)
 
         If program = 1 Then
             For i = 1 To 9
-                pregchkCost1(i, 0, secIndex) = checkDay
-                pregchkCost1(i, 1, secIndex) = dayCost
+                pregchkCost1(i, 0, checkIndex) = checkDay
+                pregchkCost1(i, 1, checkIndex) = dayCost
             Next
         Else
             For i = 1 To 9
-                pregchkCost2(i, 0, secIndex) = checkDay
-                pregchkCost2(i, 1, secIndex) = dayCost
+                pregchkCost2(i, 0, checkIndex) = checkDay
+                pregchkCost2(i, 1, checkIndex) = dayCost
             Next
         End If
 
