@@ -441,15 +441,15 @@ Partial Public Class Form1
         CmdCancel.Enabled = True
         isDone = False
         Cancel = False
-        Dim varSeq As String
+        Dim answer As String
         Min.Text = ""
         ' Only machines with one or two processors get a confirmation prompt.
         If Environment.ProcessorCount = 1 Then
-            varSeq = MsgBox("This computer has one processor this might take app. 20 min or more to run." & vbCrLf & "Do you want to continue running?", vbOKCancel)
+            answer = MsgBox("This computer has one processor this might take app. 20 min or more to run." & vbCrLf & "Do you want to continue running?", vbOKCancel)
         ElseIf Environment.ProcessorCount = 2 Then
-            varSeq = MsgBox("This computer has two processors this might take app. 10 min to run." & vbCrLf & "Do you want to continue running?", vbOKCancel)
+            answer = MsgBox("This computer has two processors this might take app. 10 min to run." & vbCrLf & "Do you want to continue running?", vbOKCancel)
         End If
-        If CDbl(varSeq) = vbCancel Then
+        If CDbl(answer) = vbCancel Then
             LblStat.Text = "Running aborted"
             CmdRun2.Enabled = True : CmdCancel.Enabled = False
             Exit Sub

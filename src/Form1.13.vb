@@ -71,8 +71,6 @@ Partial Public Class Form1
 
     Private Delegate Sub updateTextBox()
 
-    ' holds path to Desktop
-
 #End Region
 
 
@@ -150,7 +148,6 @@ Partial Public Class Form1
         ' The header row (RowIndex -1) has no data cells to style.
         If e.RowIndex = -1 Then
             Exit Sub
-            'Default rows
         End If
 
         ' This handler runs for every cell that is formatted, so colours and tooltips are set
@@ -166,17 +163,7 @@ Partial Public Class Form1
             sender.Rows(i).DefaultCellStyle.BackColor = Color.Orange
         Next
 
-        'Default rows ProgDays
-        For i = 0 To 2
-            sender.Rows(i).DefaultCellStyle.BackColor = Color.SkyBlue
-        Next
-
-        For i = 3 To 4
-            sender.Rows(i).DefaultCellStyle.BackColor = Color.Orange
-        Next
-
         For i = 1 To 7
-            sender.Columns(i).DefaultCellStyle.ForeColor = Color.Black
             sender.Columns(i).DefaultCellStyle.ForeColor = Color.Black
         Next
 
@@ -236,9 +223,9 @@ Partial Public Class Form1
 #Region "Validation"
 
 
-    Private Sub PalpCst_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PalpCst.LostFocus
-        ' Although named ValueChanged, these handlers run on LostFocus. An empty box is set back
-        ' to 0, and writing 0 to Text again keeps the shown text in step with Value.
+    Private Sub PalpCst_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PalpCst.LostFocus
+        ' These handlers run on LostFocus. An empty box is set back to 0, and writing 0 to Text
+        ' again keeps the shown text in step with Value.
         If PalpCst.Text = "" Or PalpCst.Value = 0 Then
 
             PalpCst.Value = 0
@@ -247,7 +234,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BloodCst2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BloodCst2.LostFocus
+    Private Sub BloodCst2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BloodCst2.LostFocus
         If BloodCst2.Text = "" Or BloodCst2.Value = 0 Then
 
             BloodCst2.Value = 0
@@ -255,7 +242,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub BloodCst_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BloodCst.LostFocus
+    Private Sub BloodCst_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BloodCst.LostFocus
         If BloodCst.Text = "" Or BloodCst.Value = 0 Then
 
             BloodCst.Value = 0
@@ -263,7 +250,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub UltraCst2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraCst2.LostFocus
+    Private Sub UltraCst2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraCst2.LostFocus
         If UltraCst2.Text = "" Or UltraCst2.Value = 0 Then
 
             UltraCst2.Value = 0
@@ -271,7 +258,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub UltraCst_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraCst.LostFocus
+    Private Sub UltraCst_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraCst.LostFocus
         If UltraCst.Text = "" Or UltraCst.Value = 0 Then
 
             UltraCst.Value = 0
@@ -279,7 +266,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PalpCst2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PalpCst2.LostFocus
+    Private Sub PalpCst2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PalpCst2.LostFocus
         If PalpCst2.Text = "" Or PalpCst2.Value = 0 Then
 
             PalpCst2.Value = 0
@@ -287,7 +274,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PalpCst_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PalpCst.ValueChanged
+    Private Sub PalpCst_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PalpCst.ValueChanged
 
     End Sub
 
@@ -408,9 +395,7 @@ Partial Public Class Form1
 
     Private Function sumCheck(ByVal val1 As Integer, ByVal val2 As Integer, ByVal val3 As Integer) As Integer
 
-        Dim mysum As Integer
-        mysum = val1 + val2 + val3
-        Return mysum
+        Return val1 + val2 + val3
 
     End Function
 

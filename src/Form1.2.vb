@@ -7,8 +7,6 @@ Imports FormPrinting
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Private chkCherryBefReset1 As Boolean = True
     Private chkCherryBefReset2 As Boolean = True
     Dim desktopPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
@@ -35,7 +33,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Indexed 0 to 282, so each holds 283 entries.
     ''' </summary>
-    Dim pregloss(282) As Double, pregLoss2(282) As Double
+    Dim pregloss(PregLen) As Double, pregLoss2(PregLen) As Double
     Dim ChkGestCostB As Boolean = False 'makes sure that the check gestation cost is subtracted only once per time step is passed.
     Dim SecAIDist(32) As Single 'Secondary abscission distribution
     Dim PregDyn(750, 4) As Single

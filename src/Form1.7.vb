@@ -45,7 +45,7 @@ Partial Public Class Form1
                 File.Delete(frmUpdater.MyDirectory & "\markovChain.old")
             End If
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Information)
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
 
         Try
@@ -134,7 +134,7 @@ Partial Public Class Form1
             DataRepDyn.Item(2, i).Value = CStr(Round(repro(i, 2), 4) * 100) & " %" 'OPEN AI
             ' Before the voluntary waiting period a zero non-inseminated share is shown as 100%.
             If repro(i, 3) = Nothing And i <= RepProg.VWP Then
-                DataRepDyn.Item(3, i).Value = CStr(100) & " %" 'NONINSEMINATED
+                DataRepDyn.Item(3, i).Value = "100 %" 'NONINSEMINATED
             Else
                 DataRepDyn.Item(3, i).Value = CStr(Round(repro(i, 3), 4) * 100) & " %"  'Non INSEM
             End If
@@ -161,17 +161,17 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Loads a saved result into merryA(lactation, day, pregnancy day) and then recomputes culling
-    ''' and parameters before passing it on to RevNew.
+    ''' Loads a saved result into loadedStates(lactation, day, pregnancy day) and then recomputes
+    ''' culling and parameters before passing it on to RevNew.
     ''' </summary>
     Private Sub readingResult()
         Dim j As Long
         Dim lineIdx As Long
         Const dimDay As Integer = 750
         Dim outputLoc As String
-        Dim merryA(,,) As Double
+        Dim loadedStates(,,) As Double
         Dim streamar As StreamReader
-        Dim linarr As Long
+        Dim lineCount As Long
         Dim i As Long
         Dim dimArr As Integer()
         Dim parA As Integer()
@@ -194,19 +194,19 @@ Partial Public Class Form1
         End If
         Dim LineEntries() As String
         ' Index 0 of the lactation dimension is never filled because j starts at 1.
-        ReDim merryA(9, dimDay, PregLen)
+        ReDim loadedStates(9, dimDay, PregLen)
         If System.IO.File.Exists(outputLoc) = True Then
             streamar = New StreamReader(outputLoc)
             LineEntries = System.IO.File.ReadAllLines(outputLoc)
-            linarr = LineEntries.Length
+            lineCount = LineEntries.Length
             ' These arrays hold one more slot than there are lines. Once every line is consumed,
             ' lineIdx points at that zero slot, which never equals j >= 1, so no further match
             ' occurs.
-            ReDim dimArr(linarr)
-            ReDim parA(linarr)
-            ReDim parP(linarr)
-            ReDim value(linarr)
-            For i = 0 To linarr - 1
+            ReDim dimArr(lineCount)
+            ReDim parA(lineCount)
+            ReDim parP(lineCount)
+            ReDim value(lineCount)
+            For i = 0 To lineCount - 1
                 sLineP = LineEntries(i).Split(",")
                 ' Each line is "lactation,day,pregnancy day,value". The first three fields go into
                 ' Integer arrays, so fractional text is rounded there.
@@ -221,9 +221,9 @@ Partial Public Class Form1
                         ' Lines are consumed strictly in order, so the file must be sorted by
                         ' lactation, then day, then pregnancy day. A line that breaks this order
                         ' stops all later lines from matching, and any combination not in the file
-                        ' stays 0 in merryA.
+                        ' stays 0 in loadedStates.
                         If dimArr(lineIdx) = j And parA(lineIdx) = dayI And parP(lineIdx) = pregD Then
-                            merryA(j, dayI, pregD) = value(lineIdx)
+                            loadedStates(j, dayI, pregD) = value(lineIdx)
                             lineIdx = lineIdx + 1
                         End If
                     Next
@@ -238,12 +238,8 @@ Partial Public Class Form1
         ' the pregnancy cull loop reads.
         openInvCulling(Val(TxtProgram.Text))
         Initialization()
-        Dim RepFact2 As Short
-
-        RepFact2 = CShort(DIMCut.Value)
-
         ' With own data, Initialization fills the four checks of pregChkCost, as the run's report reads them.
-        RevNew(merryA, If(ChkOwndata.Checked, pregChkCost, pregchkCost1), resBefChk1, RepCost1, VWP1, RepFact2, CByte(Val(TxtProgram.Text)))
+        RevNew(loadedStates, If(ChkOwndata.Checked, pregChkCost, pregchkCost1), resBefChk1, RepCost1, VWP1, CShort(DIMCut.Value), CByte(Val(TxtProgram.Text)))
 
     End Sub
 
@@ -291,7 +287,7 @@ Partial Public Class Form1
         ' RealVWP1 changes only when own data is used and the VWP differs from 50. Otherwise it
         ' keeps its earlier value.
         If ChkOwndata.Checked = True Then
-            If VWP1 <> CShort(50) Then
+            If VWP1 <> INDVWP Then
                 RealVWP1 = VWP1
             End If
         End If
@@ -313,11 +309,6 @@ Partial Public Class Form1
         qstr = "select * from [sheet1$]"
         DT = New OleDbDataAdapter(qstr, cn)
         DT.Fill(DTSET, "Data")
-
-        For n = 0 To 2
-            For m = 2 To 4
-            Next
-        Next
 
         ' Cull Probabilities
         For j = 1 To 9
@@ -365,8 +356,8 @@ Partial Public Class Form1
         ' Sets the ratio of the entered abortion rate to the 24.4% base curve. For example 12.2%
         ' gives 0.5, which halves each daily loss from column 10. Rows 0 to 280 fill pregnancy
         ' days 1 to 281, and slot PregLen is not written.
-        a = CSng(NumAbort.Value / 100) / 0.244F
-        a3 = CSng(NumAbort2.Value / 100) / 0.244F
+        a = CSng(NumAbort.Value / 100) / abortBase
+        a3 = CSng(NumAbort2.Value / 100) / abortBase
         ' Pass 1 fills pregloss from NumAbort, and pass 2 fills pregLoss2 from NumAbort2.
         For m = 1 To 2
             For i = 1 To PregLen - 1
@@ -438,7 +429,7 @@ Partial Public Class Form1
         End If
         ' Scales the spreadsheet cull curve by the entered rate relative to 35%. For example 35%
         ' gives 1.0 and 28% gives 0.8.
-        INP.cullFact = CSng(TxtVolCull.Value / 100) / 0.35F
+        INP.cullFact = CSng(TxtVolCull.Value / 100) / CullBase
         ' Mortality as a multiple of the voluntary cull rate. For example 4% gives 0.04 * 0.17 /
         ' 0.04 = 0.17, and 8% gives 0.34.
         Mortal = CDbl(TxtMortality.Value / 100) * 0.17 / 0.04 'How many times mortality factor over voluntary cull factor
