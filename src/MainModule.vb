@@ -35,7 +35,7 @@ Module MainModule
     Public Tmilk1, Tmilk2, Tmilk3 As Single
     Public TmilkChk As Boolean
 
-    Public temp As Integer
+    Public lastMilkBotDay As Integer
     Public PregProg(9, 750) As Double
     Public Admin As Boolean = False
     Public MainAdmin As Boolean = False
@@ -173,9 +173,7 @@ Module MainModule
             TotalMilk = MilkBot(lactation, DaysIM, preg)
         End If
 
-        Dim temp As Single
-        temp = TotalMilk * INP.MilkPrice
-        Return temp
+        Return TotalMilk * INP.MilkPrice
     End Function
 #End Region
 #Region "Net Rev"
@@ -189,7 +187,6 @@ Module MainModule
             TotalMilk = MilkBot(lactation, DaysIM, preg)
         End If
         Dim temp As Double
-        Dim temp2 As Single
         temp = TotalMilk * INP.MilkPrice
         Dim feedCost As Single
 
@@ -208,8 +205,7 @@ Module MainModule
             feedCost = feedIntake * INP.FeedPrice
         End If
 
-        temp2 = temp - feedCost
-        Return temp2
+        Return temp - feedCost
     End Function
 #End Region
 #End Region
@@ -300,27 +296,27 @@ Module MainModule
                 ' Row 0 scales the curve, rows 1 and 2 shape the early rise, row 3 is the decay
                 ' per day; the column is the lactation, 1 to 3.
                 x = MilkBotArr(0, 1) * (Math.Exp(1) ^ ((-MilkBotArr(3, 1)) * daysim)) * (1 - ((Math.Exp(1) ^ ((MilkBotArr(2, 1) - daysim) / MilkBotArr(1, 1))) / 2)) * w
-                ' temp holds the day of the previous call, so Tmilk1 to Tmilk3 grow only once per
-                ' day even when the same day is asked for again; anything else that sets temp
-                ' changes this.
-                If Not temp = daysim Then
+                ' lastMilkBotDay holds the day of the previous call, so Tmilk1 to Tmilk3 grow only
+                ' once per day even when the same day is asked for again; anything else that sets
+                ' lastMilkBotDay changes this.
+                If Not lastMilkBotDay = daysim Then
                     Tmilk1 = Tmilk1 + x
                 End If
 
             Case 2
                 x = MilkBotArr(0, 2) * (Math.Exp(1) ^ ((-MilkBotArr(3, 2)) * daysim)) * (1 - ((Math.Exp(1) ^ ((MilkBotArr(2, 2) - daysim) / MilkBotArr(1, 2))) / 2)) * w
-                If Not temp = daysim Then
+                If Not lastMilkBotDay = daysim Then
                     Tmilk2 = Tmilk2 + x
                 End If
             Case Is >= 3
                 x = MilkBotArr(0, 3) * (Math.Exp(1) ^ ((-MilkBotArr(3, 3)) * daysim)) * (1 - ((Math.Exp(1) ^ ((MilkBotArr(2, 3) - daysim) / MilkBotArr(1, 3))) / 2)) * w
                 ' Only the third lactation adds to Tmilk3; later lactations use the same curve but
                 ' are not summed.
-                If Lact = 3 And Not temp = daysim Then
+                If Lact = 3 And Not lastMilkBotDay = daysim Then
                     Tmilk3 = Tmilk3 + x
                 End If
         End Select
-        temp = daysim
+        lastMilkBotDay = daysim
         w = 1
         Return x
     End Function
@@ -455,10 +451,10 @@ Module MainModule
         Dim wpp(1000) As Double
 
         Dim condition As Integer = 399
-        Dim vwp As Long = 1000
+        Dim lastDay As Long = 1000
         Dim j As Long
         AvailabaleH(1) = start
-        For j = 1 To vwp
+        For j = 1 To lastDay
             If j <= condition Then
                 AvailabaleH(j) = start
             Else

@@ -68,8 +68,8 @@ Public Class ReproForm
         DataRepDyn.Rows.Clear() : DataRepDyn.ClearSelection()
         ReadRepro()
         openn("Repro")
-        Dim Days(750), wds, DayPD As String
-        Dim MaxDays, MaxV, I1, Cnt, str1, str2 As Short
+        Dim dayHormones(750), wds, DayPD As String
+        Dim MaxDays, MaxV, I1, Cnt, roundStart, roundEnd As Short
         Dim PrgrCAC, SecondServCFT, ProgC As Single
         Dim S1, S2, DT As String, C2, C1 As Single
         Dim SecP As Boolean
@@ -80,7 +80,6 @@ Public Class ReproForm
         Dim ProgP As Boolean, IntSP As String, SecP2, DigD1 As Short
         Dim AIPOP, WDosts2(7), MSDist, SecSDyn, SumC1, SumC2 As Single
         Dim Mdays As New System.Collections.Queue(7)
-        Dim Qdays As IEnumerator = Mdays.GetEnumerator
         Dim wkdays(750) As String
         SecP = False
         DayPD = CmbWeekday.Text
@@ -204,7 +203,6 @@ Public Class ReproForm
 
 Secser:
         Dim days1() As String
-10:
         ' Daypick numbers Sunday as 1, as WeekdayName does when told Sunday comes first, so the
         ' queue holds seven names starting at the chosen day.
         Dim j As Byte = Daypick(DayPD)
@@ -304,17 +302,17 @@ Secser:
         SecP = False
         I6 = 0
         If CmbSecSer.Text.Substring(0, 4) = "Heat" Then
-            str1 = MaxDays
-            str2 = MaxDays + EstrCycleD.Value
+            roundStart = MaxDays
+            roundEnd = MaxDays + EstrCycleD.Value
             ' One pass per estrous cycle: cows left open by the previous cycle (SecPAI) rejoin the
             ' pool, and the detected share is spread evenly over the cycle. Stops once 1% or less
             ' is still open.
-            Do While PregDyn(str1, 3) > 0.01
-                PrgrCAC = PregDyn(str1, 3) - (PregDyn(str1, 2) + PregDyn(str1, 4))
-                PregDyn(str1 + 1, 3) = PrgrCAC + SecPAI
-                C1 = PregDyn(str1 + 1, 3) * (NumInEst.Value / 100)
+            Do While PregDyn(roundStart, 3) > 0.01
+                PrgrCAC = PregDyn(roundStart, 3) - (PregDyn(roundStart, 2) + PregDyn(roundStart, 4))
+                PregDyn(roundStart + 1, 3) = PrgrCAC + SecPAI
+                C1 = PregDyn(roundStart + 1, 3) * (NumInEst.Value / 100)
                 SecPAI = 0 : Cnt = 0
-                For I1 = str1 + 1 To str2
+                For I1 = roundStart + 1 To roundEnd
                     Cnt += 1
                     PregDyn(I1, 1) = C1 / EstrCycleD.Value
                     PregDyn(I1, 4) = PregDyn(I1, 1) * (NumCREst2.Value / 100)
@@ -322,15 +320,15 @@ Secser:
                     PregDyn(I1 + 1, 3) = PregDyn(I1, 3) - (PregDyn(I1, 2) + PregDyn(I1, 4))
                     SecPAI = SecPAI + PregDyn(I1, 2)
                 Next
-                str1 = str2 : str2 = str2 + EstrCycleD.Value
+                roundStart = roundEnd : roundEnd = roundEnd + EstrCycleD.Value
             Loop
         Else
-            str2 = MaxDays + Wnibi
-            str1 = MaxDays
+            roundEnd = MaxDays + Wnibi
+            roundStart = MaxDays
             ' The TAI result is taken from the open fraction I2 days before the TAI day, a third
             ' of the program length; the Integer assignment rounds.
             I2 = Sums / 3
-            Do While PregDyn(str1 - I2, 3) > 0.01
+            Do While PregDyn(roundStart - I2, 3) > 0.01
                 SecPHe = SecPHe + 1
                 If I6 = 0 Then
                     If RepProg.HBBFTAI > 0 Then
@@ -350,14 +348,14 @@ Secser:
                     If RepProg.HBAFTAI > 0 Then
                         SecP = True
                     End If
-                    PregDyn(str1, 4) = PregDyn(str1 - I2, 3) * RepProg.CRSecSerTAI
-                    PregDyn(str1 + 1, 3) = PregDyn(str1 - I2, 3) - PregDyn(str1, 4) + SecPAI
-                    C1 = PregDyn(str1 + 1, 3) * (RepProg.HBAFTAI)
+                    PregDyn(roundStart, 4) = PregDyn(roundStart - I2, 3) * RepProg.CRSecSerTAI
+                    PregDyn(roundStart + 1, 3) = PregDyn(roundStart - I2, 3) - PregDyn(roundStart, 4) + SecPAI
+                    C1 = PregDyn(roundStart + 1, 3) * (RepProg.HBAFTAI)
                     C2 = SecPAI * RepProg.HBAFTAI / Wnibi
-                    SecSDyn = (PregDyn(str1 - I2, 3) - PregDyn(str1, 4)) * RepProg.HBAFTAI
+                    SecSDyn = (PregDyn(roundStart - I2, 3) - PregDyn(roundStart, 4)) * RepProg.HBAFTAI
                 End If
                 SecPAI = 0 : Cnt = 0
-                For I1 = str1 + 1 To str2
+                For I1 = roundStart + 1 To roundEnd
                     Cnt += 1
                     If SecP Then
                         PregDyn(I1, 1) = SecSDyn * SecAIDist(Cnt) + C2
@@ -372,16 +370,16 @@ Secser:
                 I6 = I6 + 1
                 ' The next TAI falls Int2 - 1 days after the last heat-breeding day; the days
                 ' between carry the uninseminated fraction forward.
-                str1 = I1 - 1 + Int2 - 1
-                str2 = str1 + Wnibi
-                For I1 = str1 - (Int2 - 2) To str1
+                roundStart = I1 - 1 + Int2 - 1
+                roundEnd = roundStart + Wnibi
+                For I1 = roundStart - (Int2 - 2) To roundStart
                     PregDyn(I1 + 1, 3) = PregDyn(I1, 3)
                 Next
             Loop
         End If
         I1 = 1 : I4 = 0
         If CmbFiSer.Text.Substring(0, 4) <> "Heat" Then
-            Do While I3 < str2
+            Do While I3 < roundEnd
                 If I1 = 1 And ProgP = False Then
                     ' I3 turns day offsets into days in milk: the first step counts from DIM1sInj,
                     ' later steps from the step before.
@@ -397,13 +395,13 @@ Secser:
                 End If
 
                 If I1 = 1 And ProgP = False Then
-                    Days(I3) = ReproProgHor1(I1)
+                    dayHormones(I3) = ReproProgHor1(I1)
                 ElseIf ProgP = False Then
-                    Days(I3) = ReproProgHor1(I1)
+                    dayHormones(I3) = ReproProgHor1(I1)
                 ElseIf I1 = 1 And ProgP = True Then
-                    Days(I3) = ReproProgHor2(I1)
+                    dayHormones(I3) = ReproProgHor2(I1)
                 ElseIf ProgP = True Then
-                    Days(I3) = ReproProgHor2(I1)
+                    dayHormones(I3) = ReproProgHor2(I1)
                 End If
                 If I4 = 0 And CmbFiSer.Text.Substring(0, 5) = "Cosyn" And I1 = CntP1 + 1 Then
                     ProgP = True : I4 += 1 : I1 = 1
@@ -422,8 +420,8 @@ Secser:
                 WDosts2(I1) = DataHdays.Item(I1, 5).Value
                 AICstPDPre(I1) = DataPDays.Item(I1, 5).Value
             Next
-            For I1 = RepProg.DIM1sInj To str2
-                S1 = Days(I1)
+            For I1 = RepProg.DIM1sInj To roundEnd
+                S1 = dayHormones(I1)
                 S2 = wkdays(I1).Substring(0, 3)
                 If S1 = "" Then
                     GoTo NoC
@@ -468,7 +466,7 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
                     Else
                         SumC1 = 0
                     End If
-                    printout(PregDyn, Days, wkdays, AICostInj, DigD1, SumC1)
+                    printout(PregDyn, dayHormones, wkdays, AICostInj, DigD1, SumC1)
                     ' Weekday cost of each pregnancy check, counted from the first TAI day.
                     S2 = wkdays(DIM1stTAI.Value + FsPdiag.Value).Substring(0, 3)
                     CostofAI = DaycostF(S2, AICstPDPre)
@@ -494,7 +492,7 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
                     SecondServCFT = Costt(S2)
                     SumC1 = C1 + PrgrCAC
                     SumC2 = C2 + SecondServCFT
-                    printout(PregDyn, Days, wkdays, AICostInj, DigD1, SumC1, SecP2, SumC2)
+                    printout(PregDyn, dayHormones, wkdays, AICostInj, DigD1, SumC1, SecP2, SumC2)
                     S2 = wkdays(DIM1stTAI.Value + FsPdiag.Value).Substring(0, 3)
                     CostofAI = DaycostF(S2, AICstPDPre)
                     Txt39.Text = CostofAI
@@ -522,7 +520,7 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
                     ProgC = Costt(S1)
                     ProgC = ProgC + Costt(DT)
                     SumC1 = CostofAI + ProgC
-                    printout(PregDyn, Days, wkdays, AICostInj, DigD1, SumC1)
+                    printout(PregDyn, dayHormones, wkdays, AICostInj, DigD1, SumC1)
                     S2 = wkdays(DIM1stTAI.Value + FsPdiag.Value).Substring(0, 3)
                     CostofAI = DaycostF(S2, AICstPDPre)
                     Txt39.Text = CostofAI
@@ -542,10 +540,10 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
             End If
         Else
             DifCosts()
-            For I1 = RepProg.VWP To str2
+            For I1 = RepProg.VWP To roundEnd
                 AICostInj(I1) = AllCosts.AICost * PregDyn(I1, 1)
             Next
-            printout(PregDyn, Days, wkdays, AICostInj, DigD1, SumC1)
+            printout(PregDyn, dayHormones, wkdays, AICostInj, DigD1, SumC1)
         End If
 
         ' Total herd fraction made pregnant by AI over all days.
@@ -714,8 +712,8 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
         DataRepDyn.Width = Me.Width / 2 - 100
     End Sub
     Private Sub CmbSecSer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbSecSer.SelectedIndexChanged
-        Dim Num_of_rows, Num_of_cols As Byte, CR As Boolean
-        Dim ds As New DataSet, dap As OleDbDataAdapter, Item2 As Object
+        Dim Num_of_rows, Num_of_cols As Byte, checkFlag As Boolean
+        Dim ds As New DataSet, dap As OleDbDataAdapter, checkCell As Object
         If CmbSecSer.Text.Substring(0, 4) = "Heat" Then
             GprHeatBred2.Visible = True : GprHeatBred2.Location = New Point(10, 50) : Gpr2ndProg.Visible = False
         Else
@@ -741,12 +739,12 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
                 ReproProgDyn2(i - 10) = CInt(ds.Tables("Data").Rows(i).Item(SecServ1 + 1))
                 ReproProgHor2(i - 10) = ds.Tables("Data").Rows(i).Item(SecServ1)
                 i += 1
-                Item2 = ds.Tables("Data").Rows(i).Item(SecServ1)
-                CR = IsDBNull(Item2)
-                If CR = False Then
+                checkCell = ds.Tables("Data").Rows(i).Item(SecServ1)
+                checkFlag = IsDBNull(checkCell)
+                If checkFlag = False Then
                     CntP2 = CntP2 + 1
                 End If
-            Loop Until CR = True
+            Loop Until checkFlag = True
             dap = Nothing : ds.Clear()
             Dim kintt1 = 1
             Do
@@ -771,8 +769,8 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
 
 
     Private Sub CmbFiSer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbFiSer.SelectedIndexChanged
-        Dim Num_of_rows, Num_of_cols As Byte, CR As Boolean
-        Dim ds As New DataSet, dap As OleDbDataAdapter, Item As Object
+        Dim Num_of_rows, Num_of_cols As Byte, checkFlag As Boolean
+        Dim ds As New DataSet, dap As OleDbDataAdapter, checkCell As Object
         HBBFTAI.Enabled = True
         HBBFTAI.Value = 80
         If CmbFiSer.Text.Substring(0, 4) = "Heat" Then
@@ -815,12 +813,12 @@ NoC:            If AICostInj(I1) = 0 Then AICostInj(I1) = AllCosts.AICost * Preg
                 ReproProgDyn1(i) = CInt(ds.Tables("Data").Rows(i - 1).Item(FirstServ1))
                 ReproProgHor1(i) = ds.Tables("Data").Rows(i - 1).Item(FirstServ1 - 1)
                 i += 1
-                Item = ds.Tables("Data").Rows(i - 1).Item(FirstServ1)
-                CR = IsDBNull(Item)
-                If CR = False Then
+                checkCell = ds.Tables("Data").Rows(i - 1).Item(FirstServ1)
+                checkFlag = IsDBNull(checkCell)
+                If checkFlag = False Then
                     CntP1 = CntP1 + 1
                 End If
-            Loop Until CR = True
+            Loop Until checkFlag = True
             dap = Nothing : ds.Clear()
             Dim kintt1 = 1
             Do

@@ -151,7 +151,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                       End Function
 
             ' Axis lines, ticks and labels.
-            Dim near As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center}
+            Dim rightAligned As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center}
             Dim baseV As Double = Math.Min(Math.Max(If(Double.IsNaN(area.AxisX.Crossing), y0, area.AxisX.Crossing), y0), y1)
             g.DrawLine(Pens.Black, map(x0, If(isCat, baseV, y0)), map(x1, If(isCat, baseV, y0)))
             If upright Then g.DrawLine(Pens.Black, plot.X, plot.Bottom, plot.Right, plot.Bottom) Else g.DrawLine(Pens.Black, map(x0, y0), map(x0, y1))
@@ -161,13 +161,13 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                     g.DrawString(yTexts(i), hf, Brushes.Black, p.X, plot.Bottom + 2 + hf.Height / 2, center)
                 Else
                     g.DrawLine(Pens.Black, p.X - 4, p.Y, p.X, p.Y)
-                    g.DrawString(yTexts(i), vf, Brushes.Black, p.X - 4, p.Y, near)
+                    g.DrawString(yTexts(i), vf, Brushes.Black, p.X - 4, p.Y, rightAligned)
                 End If
             Next
             If isCat Then
                 For i = 0 To cats.Count - 1
                     Dim p = map(i + 1, y0)
-                    If upright Then g.DrawString(cats(i), vf, Brushes.Black, plot.X - 4, p.Y, near) Else g.DrawString(cats(i), hf, Brushes.Black, p.X, p.Y + 2 + hf.Height / 2, center)
+                    If upright Then g.DrawString(cats(i), vf, Brushes.Black, plot.X - 4, p.Y, rightAligned) Else g.DrawString(cats(i), hf, Brushes.Black, p.X, p.Y + 2 + hf.Height / 2, center)
                 Next
             Else
                 v = Math.Ceiling(x0 / xStep - 0.000001) * xStep
