@@ -1000,11 +1000,11 @@ Partial Class Form1
         'TxtAvgDIM2
         '
         Me.TxtAvgDIM2.AutoSize = True
-        Call Me.InitializeComponentPart2()
-        Call Me.InitializeComponentPart3()
-        Call Me.InitializeComponentPart4()
-        Call Me.InitializeComponentPart5()
-        Call Me.InitializeComponentPart6()
+        Call Me.InitializeChartsAndRunTab()
+        Call Me.InitializeReproCosts()
+        Call Me.InitializeReproPrograms()
+        Call Me.InitializeBaseParameters()
+        Call Me.InitializeAbout()
     End Sub
 
 End Class
